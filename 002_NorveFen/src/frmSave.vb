@@ -1,0 +1,162 @@
+Public Class frmSave
+    Dim MyGrid As New WindowsControlLibrary1.XGrid
+    Private Sub GridBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridBindingNavigatorSaveItem.Click
+
+    End Sub
+
+    Private Sub frmSave_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim NewGrid As DataRow
+        Dim New1 As Boolean = False
+        Dim i As Integer
+
+        MyGrid = frmMain.curGrid
+        GridTableAdapter1.FillByCurrent(DsMELVOFEN.Grid, frmMain.curGrid.GridNum)
+        For i = 0 To Me.GridDataGridView.Rows.Count - 1
+            ' The Type column is unbound and is filled from the gType code. Any code outside 0 to
+            ' 4 leaves it blank.
+            Select Case Me.GridDataGridView.Rows(i).Cells("gtype").Value
+                Case 0 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Blocks"
+                Case 1 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bars"
+                Case 2 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Alpha"
+                Case 3 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Skeleton"
+                Case 4 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Num.Puzzle"
+
+            End Select
+        Next i
+        ' With no stored row for the current grid, a new one is keyed to NextGrid. Otherwise row 0
+        ' is overwritten.
+        If Me.GridDataGridView.Rows.Count = 0 Then
+            NewGrid = DsMELVOFEN.Grid.NewGridRow
+            NewGrid("gxword") = NextGrid
+            New1 = True
+        Else
+            NewGrid = DsMELVOFEN.Grid.Rows(0)
+        End If
+        With MyGrid
+            NewGrid("gX") = .sqAcross
+            NewGrid("gY") = .sqDown
+            NewGrid("gType") = .gStyle
+            NewGrid("gTitle") = .Title
+            NewGrid("gPreamble") = .Preamble
+            NewGrid("gClues") = .Clues
+            NewGrid("gSymmetry") = .Symmetry
+            NewGrid("gScore") = .Score
+            NewGrid("gAlpha") = False
+            NewGrid("gIsFull") = .GridIsFull
+            NewGrid("gScore") = .Score
+        End With
+        If New1 Then
+            DsMELVOFEN.Grid.Rows.Add(NewGrid)
+        End If
+        ' EndEdit commits any pending row edit so that Update writes it. Opening this form already
+        ' saves the current grid's settings.
+        Me.GridBindingSource.EndEdit()
+        Me.GridTableAdapter1.Update(DsMELVOFEN.Grid)
+        ' ClearBeforeFill is True, so this refill drops the unbound Type text, and row 0 has to be
+        ' labelled again below.
+        Me.GridTableAdapter1.FillByTop(DsMELVOFEN.Grid)
+        Select Case frmMain.curGrid.gStyle
+            Case 1 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bars"
+            Case 0 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Blocks"
+            Case 2 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Alpha"
+            Case 3 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Skeleton"
+
+        End Select
+    End Sub
+
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+
+    End Sub
+
+    Private Sub cmdAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAddNew.Click
+        Dim NewGrid As DataRow
+        NewGrid = DsMELVOFEN.Grid.NewGridRow
+        With MyGrid
+            NewGrid("gXword") = NextGrid
+            NewGrid("gX") = .sqAcross
+            NewGrid("gY") = .sqDown
+            NewGrid("gType") = .gStyle
+            NewGrid("gTitle") = .Title
+            NewGrid("gPreamble") = .Preamble
+            NewGrid("gClues") = .Clues
+            NewGrid("gSymmetry") = .Symmetry
+            NewGrid("gScore") = .Score
+            NewGrid("gAlpha") = False
+            NewGrid("gIsFull") = .GridIsFull
+            NewGrid("gScore") = .Score
+        End With
+        DsMELVOFEN.Grid.Rows.Add(NewGrid)
+        Select Case frmMain.curGrid.gStyle
+            ' The added row is expected at index 1, after the single row left by the form load.
+            Case 1 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bars"
+            Case 0 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Blocks"
+            Case 2 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bl. Alpha"
+            Case 3 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bl. Skeleton"
+            Case 4 : Me.GridDataGridView.Rows(1).Cells("myType").Value = "Bl. Num.Puzzle"
+
+        End Select
+        WriteLetters()
+        ' This makes cmdSave copy the clues to the new record.
+        NewRec = True
+    End Sub
+
+    Private Sub cmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSave.Click
+        Dim n As Integer
+
+        For n = 0 To Me.GridDataGridView.Rows.Count - 1
+            ' The first unnamed row stops the whole save before anything is written.
+            If IsDBNull(Me.GridDataGridView.Rows(n).Cells("gName").Value) Then
+                MessageBox.Show("Please enter a name for your grid before saving", "Crossword", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
+                Exit Sub
+            End If
+            frmMain.curGrid.gName = Me.GridDataGridView.Rows(n).Cells("gName").Value
+            frmMain.curGrid.Name = frmMain.curGrid.gName
+        Next n
+        ' Validate commits a cell still being edited before EndEdit and Update.
+        Me.Validate()
+        Me.GridBindingSource.EndEdit()
+        Me.GridTableAdapter1.Update(DsMELVOFEN.Grid)
+        WriteLetters()
+        If (MyGrid.Clues And NewRec) Then
+            CopyClues()
+        End If
+        ' CopyClues reads NextGrid, so it runs before UpdateNext.
+        frmMain.UpdateNext()
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Appends a copy of every Clues row of the current grid under NextGrid. Rows already stored
+    ''' for NextGrid are kept, so running it twice duplicates them.
+    ''' </summary>
+    Public Sub CopyClues()
+
+        Dim sSQL As String
+        Dim qdCurrent As DAO.Recordset, qdNext As DAO.Recordset
+
+
+        sSQL = "SELECT * from Clues where cXword=" & frmMain.curGrid.GridNum
+        qdCurrent = cDB.OpenRecordset(sSQL)
+        sSQL = "SELECT * from Clues where cXword=" & NextGrid
+        qdNext = cDB.OpenRecordset(sSQL)
+        ' DAO raises an error on MoveFirst when the recordset is empty, so the loop only runs once
+        ' at least one clue exists.
+        If qdCurrent.RecordCount > 0 Then
+            With qdCurrent
+                .MoveFirst()
+                Do Until .EOF = True
+                    qdNext.AddNew()
+                    qdNext.Fields("cXword").Value = NextGrid
+                    qdNext.Fields("cAD").Value = qdCurrent.Fields("cAD").Value
+                    qdNext.Fields("cNum").Value = qdCurrent.Fields("cNum").Value
+                    qdNext.Fields("cClue").Value = qdCurrent.Fields("cClue").Value
+                    qdNext.Fields("cStart").Value = qdCurrent.Fields("cStart").Value
+                    qdNext.Fields("cLength").Value = qdCurrent.Fields("cLength").Value
+                    qdNext.Update()
+                    .MoveNext()
+
+                Loop
+            End With
+        End If
+    End Sub
+End Class
