@@ -222,46 +222,6 @@ Module Module1
     End Sub
 
     ''' <summary>
-    ''' Searches drives in the order FileSystemObject lists them and returns the first root-level
-    ''' match. Returns an empty string when no drive holds the folder.
-    ''' </summary>
-    Public Function FindFolder(ByVal f As String) As String
-
-        Dim fso As Object
-        Dim drvs As Object
-        Dim dr As Object
-        Dim temp As Object
-
-        fso = CreateObject("Scripting.FileSystemObject")
-        drvs = fso.Drives
-        temp = ""
-        For Each dr In drvs
-            Select Case dr.DriveType
-                Case 1
-                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
-                        temp = dr.DriveLetter & ":\" & f
-                        FindFolder = CStr(temp)
-                        Exit Function
-                    End If
-                Case 2
-                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
-                        temp = dr.DriveLetter & ":\" & f
-                        FindFolder = CStr(temp)
-                        Exit Function
-                    End If
-                Case 3
-                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
-                        ' A network drive yields its share path instead of the drive letter.
-                        temp = dr.ShareName & "\" & f
-                        FindFolder = CStr(temp)
-                        Exit Function
-                    End If
-            End Select
-        Next
-        FindFolder = CStr(temp)
-    End Function
-
-    ''' <summary>
     ''' Centres f over frmMain, not the screen. For example, frmMain at Left 100 and Width 800 with
     ''' f of Width 300 gives f.Left = 500 - 150 = 350. The result can land off-screen when frmMain
     ''' is near an edge.

@@ -1,0 +1,21 @@
+-- Schema of Phrases.mdb: one table a length without spaces; spval holds where the spaces were.
+CREATE TABLE [8] (phrase VARCHAR(8), spval INTEGER, sorted VARCHAR(8));
+CREATE TABLE [9] (phrase VARCHAR(9), spval INTEGER, sorted VARCHAR(9));
+CREATE TABLE [10] (phrase VARCHAR(10), spval INTEGER, sorted VARCHAR(10));
+CREATE TABLE [11] (phrase VARCHAR(11), spval INTEGER, sorted VARCHAR(11));
+CREATE TABLE [12] (phrase VARCHAR(12), spval INTEGER, sorted VARCHAR(12));
+CREATE TABLE [13] (phrase VARCHAR(13), spval INTEGER, sorted VARCHAR(13));
+CREATE TABLE [14] (phrase VARCHAR(14), spval INTEGER, sorted VARCHAR(14));
+CREATE TABLE [15] (phrase VARCHAR(15), spval INTEGER, sorted VARCHAR(15));
+CREATE TABLE [16] (phrase VARCHAR(16), spval INTEGER, sorted VARCHAR(16));
+CREATE TABLE [17] (phrase VARCHAR(17), spval INTEGER, sorted VARCHAR(17));
+CREATE TABLE [18] (phrase VARCHAR(18), spval INTEGER, sorted VARCHAR(18));
+CREATE TABLE [19] (phrase VARCHAR(19), spval INTEGER, sorted VARCHAR(19));
+CREATE TABLE [20] (phrase VARCHAR(20), spval INTEGER, sorted VARCHAR(20));
+CREATE TABLE [21] (phrase VARCHAR(21), spval INTEGER, sorted VARCHAR(21));
+CREATE TABLE [22] (phrase VARCHAR(22), spval INTEGER, sorted VARCHAR(22));
+CREATE TABLE [23] (phrase VARCHAR(23), spval INTEGER, sorted VARCHAR(23));
+CREATE TABLE [24] (phrase VARCHAR(24), spval INTEGER, sorted VARCHAR(24));
+CREATE TABLE [25] (phrase VARCHAR(25), spval INTEGER, sorted VARCHAR(25));
+CREATE TABLE [26] (phrase VARCHAR(26), spval INTEGER, sorted VARCHAR(26));
+CREATE TABLE [27] (phrase VARCHAR(27), spval INTEGER, sorted VARCHAR(27));

@@ -1,0 +1,26 @@
+-- Schema of Words.mdb: one table a word length, named by it; sorted holds the letters in order.
+CREATE TABLE [3] (word VARCHAR(3), sorted VARCHAR(3));
+CREATE TABLE [4] (word VARCHAR(4), sorted VARCHAR(4));
+CREATE TABLE [5] (word VARCHAR(5), sorted VARCHAR(5));
+CREATE TABLE [6] (word VARCHAR(6), sorted VARCHAR(6));
+CREATE TABLE [7] (word VARCHAR(7), sorted VARCHAR(7));
+CREATE TABLE [8] (word VARCHAR(8), sorted VARCHAR(8));
+CREATE TABLE [9] (word VARCHAR(9), sorted VARCHAR(9));
+CREATE TABLE [10] (word VARCHAR(10), sorted VARCHAR(10));
+CREATE TABLE [11] (word VARCHAR(11), sorted VARCHAR(11));
+CREATE TABLE [12] (word VARCHAR(12), sorted VARCHAR(12));
+CREATE TABLE [13] (word VARCHAR(13), sorted VARCHAR(13));
+CREATE TABLE [14] (word VARCHAR(14), sorted VARCHAR(14));
+CREATE TABLE [15] (word VARCHAR(15), sorted VARCHAR(15));
+CREATE TABLE [16] (word VARCHAR(16), sorted VARCHAR(16));
+CREATE TABLE [17] (word VARCHAR(17), sorted VARCHAR(17));
+CREATE TABLE [18] (word VARCHAR(18), sorted VARCHAR(18));
+CREATE TABLE [19] (word VARCHAR(19), sorted VARCHAR(19));
+CREATE TABLE [20] (word VARCHAR(20), sorted VARCHAR(20));
+CREATE TABLE [21] (word VARCHAR(21), sorted VARCHAR(21));
+CREATE TABLE [22] (word VARCHAR(22), sorted VARCHAR(22));
+CREATE TABLE [23] (word VARCHAR(23), sorted VARCHAR(23));
+CREATE TABLE [24] (word VARCHAR(24), sorted VARCHAR(24));
+CREATE TABLE [25] (word VARCHAR(25), sorted VARCHAR(25));
+CREATE TABLE [26] (word VARCHAR(26), sorted VARCHAR(26));
+CREATE TABLE [27] (word VARCHAR(27), sorted VARCHAR(27));

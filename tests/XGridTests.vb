@@ -1,0 +1,78 @@
+Imports WindowsControlLibrary1
+
+Public Class XGridTests
+    ''' <summary>A 5 by 5 grid of the given style, drawn on a window.</summary>
+    Private Shared Function NewGrid(ByVal Style As XGrid.GridStyle) As XGrid
+        Dim g As New XGrid
+        g.gStyle = Style
+        g.sqAcross = 5
+        g.sqDown = 5
+        ReDim g.sqGrid(g.sqDown, g.sqAcross)
+        g.SetSize()
+        g.CreateControl()
+        g.Draw()
+        Return g
+    End Function
+
+    Private Shared Sub Fill(ByVal g As XGrid)
+        For y As Integer = 0 To 4
+            For x As Integer = 0 To 4
+                g.CurY = y
+                g.CurX = x
+                If g.sqGrid(y, x).EndOf = XGrid.EndWords.None Then g.AddLetter(Chr(65 + x))
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NumberingWritesOneClueRowPerEntry()
+        NewFolder()
+        Query("INSERT INTO Grid (gXword, gX, gY, gType) VALUES (7, 5, 5, 0)")
+        Dim g As XGrid = NewGrid(XGrid.GridStyle.Blocks)
+        g.GridNum = 7
+        ' Blocks at (0,2) and its mirror (4,2): rows 0 and 4 hold two 2-letter entries.
+        g.CurY = 0 : g.CurX = 2 : g.FillBlock()
+        Fill(g)
+        Assert.True(g.GridIsFull)
+        g.NumberGrid()
+
+        Assert.Equal(1, g.sqGrid(0, 0).ClueNum)
+        Assert.Equal(2, g.sqGrid(0, 1).ClueNum)
+        Assert.Equal(3, g.sqGrid(0, 3).ClueNum)
+        Assert.Equal(5, g.sqGrid(1, 0).ClueNum)
+        Dim Rows As DataTable = Query("SELECT cAD, cNum, cLength, cClue FROM Clues WHERE cXword=7 ORDER BY cAD, cNum")
+        Dim Got As New List(Of String)
+        For Each r As DataRow In Rows.Rows
+            Got.Add(r("cAD") & r("cNum") & "/" & r("cLength"))
+        Next
+        Assert.Equal("A1/2 A3/2 A5/5 A7/5 A8/5 A9/2 A10/2 D1/5 D2/5 D3/5 D4/5 D6/3", String.Join(" ", Got))
+        Assert.Equal(" 1 (2)", Rows.Rows(0)("cClue"))
+        Assert.True(CBool(Query("SELECT gClues FROM Grid WHERE gXword=7").Rows(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub BlockLandsOnItsMirrorSquare()
+        Dim g As XGrid = NewGrid(XGrid.GridStyle.Blocks)
+        g.CurY = 1 : g.CurX = 0 : g.FillBlock()
+        Assert.Equal(XGrid.EndWords.Block, g.sqGrid(3, 4).EndOf)
+        g.CurY = 1 : g.CurX = 0 : g.DelBlock()
+        Assert.Equal(XGrid.EndWords.None, g.sqGrid(3, 4).EndOf)
+        g.Symmetry = False
+        g.CurY = 1 : g.CurX = 0 : g.FillBlock()
+        Assert.Equal(XGrid.EndWords.None, g.sqGrid(3, 4).EndOf)
+    End Sub
+
+    <Fact>
+    Public Sub BarLandsOnItsMirrorEdge()
+        Dim g As XGrid = NewGrid(XGrid.GridStyle.Bars)
+        ' A bar right of (2,1) turns half round to the left edge of (2,3), the right edge of (2,2).
+        g.CurY = 2 : g.CurX = 1 : g.AddBar(XGrid.EndWords.BarVert)
+        Assert.Equal(XGrid.EndWords.BarVert, g.sqGrid(2, 1).EndOf)
+        Assert.Equal(XGrid.EndWords.BarVert, g.sqGrid(2, 2).EndOf)
+        ' A bar under (0,1) maps to the bottom of (3,3).
+        g.CurY = 0 : g.CurX = 1 : g.AddBar(XGrid.EndWords.BarHoriz)
+        Assert.Equal(XGrid.EndWords.BarHoriz, g.sqGrid(3, 3).EndOf)
+        g.CurY = 0 : g.CurX = 1 : g.DelBar(XGrid.EndWords.BarHoriz)
+        Assert.Equal(XGrid.EndWords.None, g.sqGrid(3, 3).EndOf)
+    End Sub
+End Class
