@@ -183,6 +183,7 @@ Partial Class frmBatchPrint
 		DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
 		Me.GridDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
 		Me.GridDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.gXword, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.gType, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.Type, Me.Print, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewCheckBoxColumn3, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewCheckBoxColumn5})
+		Me.GridDataGridView.AllowUserToAddRows = False
 		Me.GridDataGridView.DataSource = Me.GridBindingSource
 		Me.GridDataGridView.Dock = System.Windows.Forms.DockStyle.Top
 		Me.GridDataGridView.Location = New System.Drawing.Point(0, 25)

@@ -57,6 +57,7 @@ Partial Class frmDelete
         Me.grdDelete.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
         Me.grdDelete.AutoGenerateColumns = False
         Me.grdDelete.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.gxWord, Me.gX, Me.gY, Me.gType, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.gName, Me.Type, Me.Delete, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewCheckBoxColumn2, Me.DataGridViewCheckBoxColumn3, Me.DataGridViewCheckBoxColumn4, Me.DataGridViewCheckBoxColumn5})
+        Me.grdDelete.AllowUserToAddRows = False
         Me.grdDelete.DataSource = Me.GridBindingSource
         Me.grdDelete.Dock = System.Windows.Forms.DockStyle.Fill
         Me.grdDelete.Location = New System.Drawing.Point(0, 0)

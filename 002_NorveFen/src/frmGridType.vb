@@ -20,7 +20,7 @@ Public Class frmGridType
         '
         With frmMain.curGrid
             .GridNum = 0
-            .gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBlocks
+            .gStyle = WindowsControlLibrary1.XGrid.GridStyle.Blocks
             .sqAcross = 15
             .sqDown = 15
             .Symmetry = True
@@ -45,16 +45,16 @@ Public Class frmGridType
     Private Sub optBlocks_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optBlocks.CheckedChanged
         If optBlocks.Checked = True Then
             If optClueNormal.Checked = True Then
-                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBlocks       ' Select the blocks style
+                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.Blocks       ' Select the blocks style
                 sbAcross.Value = 15
                 sbDown.Value = 15
             Else
-                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsAlphaBlocks ' Select the Alphanumeric blocks style
+                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.BlocksAlpha ' Select the Alphanumeric blocks style
                 sbAcross.Value = 15
                 sbDown.Value = 15
             End If
         Else
-            frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBars ' Select the bars style
+            frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.Bars ' Select the bars style
             sbAcross.Value = 12
             sbDown.Value = 12
         End If
@@ -71,16 +71,16 @@ Public Class frmGridType
     Private Sub optBars_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optBars.CheckedChanged
         If optBlocks.Checked = True Then
             If optClueNormal.Checked = True Then
-                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBlocks       ' Select the blocks style
+                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.Blocks       ' Select the blocks style
                 sbAcross.Value = 15
                 sbDown.Value = 15
             Else
-                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsAlphaBlocks ' Select the Alphanumeric blocks style
+                frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.BlocksAlpha ' Select the Alphanumeric blocks style
                 sbAcross.Value = 15
                 sbDown.Value = 15
             End If
         Else
-            frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBars ' Select the bars style
+            frmMain.curGrid.gStyle = WindowsControlLibrary1.XGrid.GridStyle.Bars ' Select the bars style
             sbAcross.Value = 12
             sbDown.Value = 12
         End If
@@ -142,11 +142,11 @@ Public Class frmGridType
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         With frmMain.curGrid
             If Not optBlocks.Checked Then
-                .gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBars        ' Select the bars style
+                .gStyle = WindowsControlLibrary1.XGrid.GridStyle.Bars        ' Select the bars style
             ElseIf optClueNormal.Checked Then
-                .gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsBlocks      ' Select the blocks style
+                .gStyle = WindowsControlLibrary1.XGrid.GridStyle.Blocks      ' Select the blocks style
             Else
-                .gStyle = WindowsControlLibrary1.XGrid.GridStyle.gsAlphaBlocks
+                .gStyle = WindowsControlLibrary1.XGrid.GridStyle.BlocksAlpha
             End If
             .sqAcross = sbAcross.Value
             .sqDown = sbDown.Value

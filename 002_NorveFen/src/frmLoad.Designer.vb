@@ -229,6 +229,7 @@ Partial Class frmLoad
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.GridDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.GridDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.gXword, Me.gIsFull, Me.gX, Me.gY, Me.gType, Me.gTitle, Me.gPreamble, Me.gName, Me.MyType, Me.gClues, Me.gSymmetry, Me.gScore, Me.gAlpha})
+        Me.GridDataGridView.AllowUserToAddRows = False
         Me.GridDataGridView.DataSource = Me.GridBindingSource
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.Color.Linen

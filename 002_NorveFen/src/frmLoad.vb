@@ -149,6 +149,17 @@ Public Class frmLoad
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's DataGridView raises no RowHeaderMouseClick, so a click on a row header is passed on
+    ''' from MouseClick; where the event was raised, the form is gone by then.
+    ''' </summary>
+    Private Sub GridDataGridView_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GridDataGridView.MouseClick
+        Dim hit As DataGridView.HitTestInfo = GridDataGridView.HitTest(e.X, e.Y)
+        If Not IsDisposed AndAlso hit.Type = DataGridViewHitTestType.RowHeader Then
+            GridDataGridView_RowHeaderMouseClick(sender, New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
+        End If
+    End Sub
+
     Private Sub cmdSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearch.Click
         If txtName.Text = "" Then
             MessageBox.Show("Please enter grid name", _
@@ -356,7 +367,7 @@ Public Class frmLoad
             .Fields("gXword").Value = nxt
             .Fields("gX").Value = frmMain.curGrid.sqAcross
             .Fields("gY").Value = frmMain.curGrid.sqDown
-            .Fields("gType").Value = GridStyle.SkeletonLetters '3
+            .Fields("gType").Value = GridStyle.Skeleton '3
             .Fields("gTitle").Value = frmMain.curGrid.Title
             .Fields("gPreamble").Value = frmMain.curGrid.Preamble
             .Fields("gName").Value = frmMain.curGrid.Name & "Sk"
@@ -397,7 +408,7 @@ Public Class frmLoad
             .Fields("gXword").Value = nxt
             .Fields("gX").Value = frmMain.curGrid.sqAcross
             .Fields("gY").Value = frmMain.curGrid.sqDown
-            .Fields("gType").Value = GridStyle.NumberPuzzles '4
+            .Fields("gType").Value = GridStyle.NumberPuzzle '4
             .Fields("gTitle").Value = frmMain.curGrid.Title
             .Fields("gPreamble").Value = frmMain.curGrid.Preamble
             .Fields("gName").Value = frmMain.curGrid.Name & "NP"

@@ -9,6 +9,7 @@ Public Class frmSave
         Dim New1 As Boolean = False
         Dim i As Integer
 
+        NewRec = False
         MyGrid = frmMain.curGrid
         GridTableAdapter1.FillByCurrent(DsMELVOFEN.Grid, frmMain.curGrid.GridNum)
         For i = 0 To Me.GridDataGridView.Rows.Count - 1
@@ -158,5 +159,39 @@ Public Class frmSave
                 Loop
             End With
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Writes every square of the grid to Letters, in place of the old rows, under the number of
+    ''' the grid being saved: NextGrid for a grid never saved (GridNum 0), which then takes that
+    ''' number, and for the row "Add New Record" added; else GridNum.
+    ''' </summary>
+    Public Sub WriteLetters()
+        Dim qd As DAO.QueryDef
+        Dim rsLetters As DAO.Recordset
+        Dim y As Integer, x As Integer
+
+        With frmMain.curGrid
+            If .GridNum = 0 Then .GridNum = NextGrid
+            qd = cDB.CreateQueryDef("", "PARAMETERS pXword Long; DELETE * FROM Letters WHERE lXword=pXword")
+            qd.Parameters("pXword").Value = IIf(NewRec, NextGrid, .GridNum)
+            qd.Execute()
+            rsLetters = cDB.OpenRecordset("SELECT * FROM Letters WHERE lXword=0")
+            For y = 0 To .sqDown - 1
+                For x = 0 To .sqAcross - 1
+                    rsLetters.AddNew()
+                    rsLetters.Fields("lXword").Value = qd.Parameters("pXword").Value
+                    rsLetters.Fields("lY").Value = y
+                    rsLetters.Fields("lX").Value = x
+                    rsLetters.Fields("lLetter").Value = .sqGrid(y, x).Letter
+                    rsLetters.Fields("lNum").Value = .sqGrid(y, x).ClueNum
+                    rsLetters.Fields("lBlock").Value = .sqGrid(y, x).EndOf
+                    rsLetters.Fields("lSolved").Value = .sqGrid(y, x).Answer
+                    rsLetters.Fields("lBlockShown").Value = .sqGrid(y, x).BlockShown
+                    rsLetters.Fields("lNumShown").Value = .sqGrid(y, x).NumShown
+                    rsLetters.Update()
+                Next
+            Next
+        End With
     End Sub
 End Class

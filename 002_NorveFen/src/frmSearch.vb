@@ -18,15 +18,15 @@ Public Class frmSearch
         If sdir = XGrid.Direction.Down Then
             For y As Integer = SearchY To SearchY + l - 1
                 ' In setting mode the pattern uses the Letter values, otherwise the solver's
-                ' Answer values; 0 marks an empty square.
+                ' Answer values; Nothing, the null character, marks an empty square.
                 If frmMain.curGrid.Setting Then
-                    If frmMain.curGrid.sqGrid(y, SearchX).Letter = 0 Then
+                    If frmMain.curGrid.sqGrid(y, SearchX).Letter = Nothing Then
                         s = s & "?"
                     Else
                         s = s & frmMain.curGrid.sqGrid(y, SearchX).Letter
                     End If
                 Else
-                    If frmMain.curGrid.sqGrid(y, SearchX).Answer = 0 Then
+                    If frmMain.curGrid.sqGrid(y, SearchX).Answer = Nothing Then
                         s = s & "?"
                     Else
                         s = s & frmMain.curGrid.sqGrid(y, SearchX).Answer
@@ -36,13 +36,13 @@ Public Class frmSearch
         Else
             For x As Integer = SearchX To SearchX + l - 1
                 If frmMain.curGrid.Setting Then
-                    If frmMain.curGrid.sqGrid(SearchY, x).Letter = 0 Then
+                    If frmMain.curGrid.sqGrid(SearchY, x).Letter = Nothing Then
                         s = s & "?"
                     Else
                         s = s & frmMain.curGrid.sqGrid(SearchY, x).Letter
                     End If
                 Else
-                    If frmMain.curGrid.sqGrid(SearchY, x).Answer = 0 Then
+                    If frmMain.curGrid.sqGrid(SearchY, x).Answer = Nothing Then
                         s = s & "?"
                     Else
                         s = s & frmMain.curGrid.sqGrid(SearchY, x).Answer

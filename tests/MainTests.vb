@@ -1,0 +1,144 @@
+Imports NorveFen
+
+''' <summary>The main window and the dialogs it opens, on fresh databases.</summary>
+Public Class MainTests
+    Private Shared Sub AddGrid(ByVal Num As Integer, ByVal Name As String, Optional ByVal Full As Integer = 0)
+        Query("INSERT INTO Grid (gXword, gX, gY, gType, gTitle, gName, gClues, gIsFull) VALUES (" & Num & ", 5, 5, 0, 'T" & Num & "', '" & Name & "', " & Full & ", " & Full & ")")
+        Query("INSERT INTO Letters (lXword, lY, lX, lLetter, lBlock) VALUES (" & Num & ", 0, 0, 'Q', 0)")
+        Query("INSERT INTO Letters (lXword, lY, lX, lBlock) VALUES (" & Num & ", 0, 1, 1)")
+    End Sub
+
+    <Fact>
+    Public Sub StartShowsTheFilesIconsAndOpensTheDatabases()
+        Dim f As frmMain = Start()
+        Assert.NotNull(Module1.wDB)
+        Assert.NotNull(Module1.pDB)
+        Assert.NotNull(Module1.cDB)
+        Assert.True(f.ToolStrip1.Items("B01").Enabled)
+        Assert.True(f.ToolStrip1.Items("B10").Enabled)
+        Assert.Equal(New String() {"Clues", "Results"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
+        Assert.Equal(Color.FromArgb(-65536), f.curGrid.FillColour.Color)
+        Assert.Equal(1, Module1.NextGrid)
+    End Sub
+
+    <Fact>
+    Public Sub NewGridOfBarsDrawsAnEmptyGridOfItsSize()
+        Dim f As frmMain = Start()
+        OnDialog(Of frmGridType)(Sub(d)
+                                     d.optBars.Checked = True
+                                     d.Button1.PerformClick()
+                                 End Sub)
+        Click(f, 1)
+        Assert.Equal(WindowsControlLibrary1.XGrid.GridStyle.Bars, f.curGrid.gStyle)
+        Assert.Equal(12, f.curGrid.sqAcross)
+        Assert.Equal(12 * 32 + 1, f.curGrid.Width)
+        Assert.True(f.curGrid.Setting)
+        Assert.Equal(WindowsControlLibrary1.XGrid.EndWords.None, f.curGrid.sqGrid(11, 11).EndOf)
+    End Sub
+
+    <Fact>
+    Public Sub OpenListsTheGridsFindsOneByNameAndDrawsThePickedOne()
+        Dim f As frmMain = Start()
+        AddGrid(1, "alpha")
+        AddGrid(2, "beta")
+        Dim Listed As Integer
+        OnDialog(Of frmLoad)(Sub(d)
+                                 Listed = d.GridDataGridView.Rows.Count
+                                 d.txtName.Text = "gamma"
+                                 d.cmdSearch.PerformClick()
+                                 d.txtName.Text = "beta"
+                                 d.cmdSearch.PerformClick()
+                                 Dim Row As Rectangle = d.GridDataGridView.GetRowDisplayRectangle(d.GridDataGridView.SelectedRows(0).Index, False)
+                                 CallPrivate(d.GridDataGridView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Row.X + 5, Row.Y + 5, 0))
+                             End Sub)
+        Click(f, 2)
+        Assert.Equal(2, Listed)
+        Assert.Equal(New String() {"gamma not found - sorry"}, Messages.ToArray())
+        Assert.Equal(2, f.curGrid.GridNum)
+        Assert.Equal("Q"c, f.curGrid.sqGrid(0, 0).Letter)
+        Assert.Equal(WindowsControlLibrary1.XGrid.EndWords.Block, f.curGrid.sqGrid(0, 1).EndOf)
+        Assert.True(f.ToolStrip1.Items("B01").Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheMarkedGridWithItsLetters()
+        Dim f As frmMain = Start()
+        AddGrid(1, "keep")
+        AddGrid(2, "drop")
+        Answer(DialogResult.Yes)
+        OnDialog(Of frmDelete)(Sub(d)
+                                   d.grdDelete.Rows(1).Cells("Delete").Value = "y"
+                                   d.cmdDelete.PerformClick()
+                               End Sub)
+        Click(f, 4)
+        Assert.Equal("This will delete all grids marked as Y - Are you sure", Messages(0))
+        Assert.Equal(1, Query("SELECT * FROM Grid").Rows.Count)
+        Assert.Equal(0, Query("SELECT * FROM Letters WHERE lXword=2").Rows.Count)
+        Assert.Equal(2, Query("SELECT * FROM Letters WHERE lXword=1").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DictionaryAddsFindsAndDeletesWordsAndPhrases()
+        Dim f As frmMain = Start()
+        Dim Found As String = ""
+        For Each r As DialogResult In {DialogResult.OK, DialogResult.OK, DialogResult.OK, DialogResult.Yes}
+            Answer(r)
+        Next
+        OnDialog(Of frmDictionary)(Sub(d)
+                                       d.txtWord.Text = "crane"
+                                       d.cmdFind.PerformClick()
+                                       d.cmdAdd.PerformClick()
+                                       d.cmdAdd.PerformClick()
+                                       d.cmdFind.PerformClick()
+                                       Found = d.lbFoundOK.Text
+                                       d.txtWord.Text = "ice cream"
+                                       d.cmdAdd.PerformClick()
+                                       d.cmdFind.PerformClick()
+                                       d.txtWord.Text = "ab"
+                                       d.cmdFind.PerformClick()
+                                       d.txtWord.Text = "crane"
+                                       d.cmdDelete.PerformClick()
+                                       d.cmdExit.PerformClick()
+                                   End Sub)
+        Click(f, 6)
+        Assert.Equal("The word crane was found OK", Found)
+        Assert.Equal(New String() {"crane was not found in the dictionary", "crane is already in the dictionary",
+                                   "Minimum length of word is 3 letters", "This will delete crane - Are you sure ?"}, Messages.ToArray())
+        Assert.Equal(0, Query("SELECT * FROM [5]", "Words").Rows.Count)
+        Dim Phrase As DataRow = Query("SELECT * FROM [8]", "Phrases").Rows(0)
+        Assert.Equal("icecream", Phrase("phrase"))
+        Assert.Equal("ice cream", ReturnPhrase(CountSpaces(Phrase("spval")), Phrase("spval"), "icecream", " "))
+    End Sub
+
+    <Fact>
+    Public Sub OptionsStoreTheColoursAndCancelDropsThem()
+        Dim f As frmMain = Start()
+        OnDialog(Of frmOptions)(Sub(d)
+                                    d.pbLine.BackColor = Color.Blue
+                                    d.cmdCancel.PerformClick()
+                                End Sub)
+        Click(f, 9)
+        Assert.Equal(Color.Black.ToArgb(), CInt(Query("SELECT LineColour FROM Control").Rows(0)(0)))
+        OnDialog(Of frmOptions)(Sub(d)
+                                    d.pbLine.BackColor = Color.Blue
+                                    d.pbBlock.BackColor = Color.Green
+                                    d.cmdExit.PerformClick()
+                                End Sub)
+        Click(f, 9)
+        Assert.Equal(Color.Blue.ToArgb(), CInt(Query("SELECT LineColour FROM Control").Rows(0)(0)))
+        Assert.Equal(Color.Green.ToArgb(), f.curGrid.FillColour.Color.ToArgb())
+        ' The next start applies them again.
+        f.Close()
+        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
+        f = Global.NorveFen.My.MyProject.Forms.frmMain
+        f.Show()
+        Assert.Equal(Color.Blue.ToArgb(), f.curGrid.LineColour.Color.ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheProgram()
+        Dim f As frmMain = Start()
+        Click(f, 10)
+        Assert.True(f.IsDisposed)
+    End Sub
+End Class

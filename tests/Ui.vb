@@ -1,0 +1,83 @@
+Imports NorveFen
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Drives the program's forms: starts the main window on fresh databases, acts on a dialog while
+''' it is shown modally, and answers message boxes (Mono's MessageBoxForm), keeping their texts.
+''' </summary>
+Public Module Ui
+    ''' <summary>The texts of the message boxes answered since the last Start.</summary>
+    Public Messages As New List(Of String)
+    Private Answers As New Queue(Of DialogResult)
+    ''' <summary>Two timers, since Mono fires no timer again while its Tick runs: acts often open message boxes.</summary>
+    Private WithEvents Ticker As New Timer With {.Interval = 30}
+    Private WithEvents MessageTicker As New Timer With {.Interval = 30}
+    Private Acts As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private Failure As Exception
+
+    Public Function Start() As frmMain
+        NewFolder()
+        Messages.Clear()
+        Answers.Clear()
+        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
+        Dim f As frmMain = Global.NorveFen.My.MyProject.Forms.frmMain
+        f.Show()
+        Application.DoEvents()
+        Ticker.Start()
+        MessageTicker.Start()
+        Return f
+    End Function
+
+    ''' <summary>Answers the next message box with r.</summary>
+    Public Sub Answer(ByVal r As DialogResult)
+        Answers.Enqueue(r)
+    End Sub
+
+    ''' <summary>Runs act on the next form of type T to be shown.</summary>
+    Public Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
+        Acts.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(CType(f, T))))
+    End Sub
+
+    ''' <summary>Clicks the main window's toolbar button of that index.</summary>
+    Public Sub Click(ByVal f As frmMain, ByVal Index As Integer)
+        Failure = Nothing
+        f.ToolStrip1.Items("B" & Format(Index, "00")).PerformClick()
+        Application.DoEvents()
+        If Failure IsNot Nothing Then Throw New Exception("in the dialog", Failure)
+    End Sub
+
+    Private Sub MessageTicker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles MessageTicker.Tick
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            If f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+                f.Close()
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
+        For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+            If Not f.Visible Then Continue For
+            Dim i As Integer = Acts.FindIndex(Function(a) a.Key Is f.GetType())
+            If i >= 0 Then
+                Dim act As Action(Of Form) = Acts(i).Value
+                Acts.RemoveAt(i)
+                Try
+                    act(f)
+                Catch ex As Exception
+                    Failure = ex
+                    f.Close()
+                End Try
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Runs a private member of a form, such as an event handler the designer wires.</summary>
+    Public Sub CallPrivate(ByVal o As Object, ByVal Name As String, ByVal ParamArray Args() As Object)
+        o.GetType().GetMethod(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, Args)
+    End Sub
+End Module
