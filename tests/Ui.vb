@@ -10,9 +10,11 @@ Public Module Ui
     ''' <summary>The texts of the message boxes answered since the last Start.</summary>
     Public Messages As New List(Of String)
     Private Answers As New Queue(Of DialogResult)
+    Private Inputs As New Queue(Of String)
     ''' <summary>Two timers, since Mono fires no timer again while its Tick runs: acts often open message boxes.</summary>
-    Private WithEvents Ticker As New Timer With {.Interval = 30}
-    Private WithEvents MessageTicker As New Timer With {.Interval = 30}
+    ''' Both are made anew by Start on the test's own thread, whose message loop runs them.
+    Private WithEvents Ticker As Timer
+    Private WithEvents MessageTicker As Timer
     Private Acts As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private Failure As Exception
 
@@ -24,14 +26,20 @@ Public Module Ui
         Dim f As frmMain = Global.NorveFen.My.MyProject.Forms.frmMain
         f.Show()
         Application.DoEvents()
-        Ticker.Start()
-        MessageTicker.Start()
+        If Ticker IsNot Nothing Then Ticker.Dispose() : MessageTicker.Dispose()
+        Ticker = New Timer With {.Interval = 30, .Enabled = True}
+        MessageTicker = New Timer With {.Interval = 30, .Enabled = True}
         Return f
     End Function
 
     ''' <summary>Answers the next message box with r.</summary>
     Public Sub Answer(ByVal r As DialogResult)
         Answers.Enqueue(r)
+    End Sub
+
+    ''' <summary>Types s into the next input box (InputBox) and presses OK.</summary>
+    Public Sub Input(ByVal s As String)
+        Inputs.Enqueue(s)
     End Sub
 
     ''' <summary>Runs act on the next form of type T to be shown.</summary>
@@ -49,10 +57,15 @@ Public Module Ui
 
     Private Sub MessageTicker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles MessageTicker.Tick
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-            If f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
+            If Not f.IsDisposed AndAlso f.Visible AndAlso f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
                 f.Close()
+                Exit Sub
+            End If
+            If Not f.IsDisposed AndAlso f.Visible AndAlso f.GetType() Is GetType(Form) AndAlso f.AcceptButton IsNot Nothing AndAlso Inputs.Count > 0 Then
+                f.Controls.OfType(Of TextBox)().First().Text = Inputs.Dequeue()
+                f.AcceptButton.PerformClick()
                 Exit Sub
             End If
         Next
@@ -60,7 +73,7 @@ Public Module Ui
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-            If Not f.Visible Then Continue For
+            If f.IsDisposed OrElse Not f.Visible Then Continue For
             Dim i As Integer = Acts.FindIndex(Function(a) a.Key Is f.GetType())
             If i >= 0 Then
                 Dim act As Action(Of Form) = Acts(i).Value
@@ -73,6 +86,18 @@ Public Module Ui
                 End Try
                 Exit Sub
             End If
+        Next
+    End Sub
+
+    ''' <summary>Clicks the grid on the square (y, x).</summary>
+    Public Sub ClickSquare(ByVal f As frmMain, ByVal y As Integer, ByVal x As Integer)
+        CallPrivate(f.curGrid, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, x * f.curGrid.SqWidth + 5, y * f.curGrid.SqHeight + 5, 0))
+    End Sub
+
+    ''' <summary>Types the letters on the grid as a user does.</summary>
+    Public Sub Type(ByVal f As frmMain, ByVal Letters As String)
+        For Each c As Char In Letters
+            CallPrivate(f.curGrid, "OnKeyPress", New KeyPressEventArgs(c))
         Next
     End Sub
 

@@ -27,6 +27,7 @@ Partial Class frmMain
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.Clues = New System.Windows.Forms.TabPage
         Me.lbClues = New System.Windows.Forms.ListBox
+        Me.txtClue = New System.Windows.Forms.TextBox
         Me.Results = New System.Windows.Forms.TabPage
         Me.lbResults = New System.Windows.Forms.ListBox
         Me.TabControl1.SuspendLayout()
@@ -69,6 +70,7 @@ Partial Class frmMain
         'Clues
         '
         Me.Clues.Controls.Add(Me.lbClues)
+        Me.Clues.Controls.Add(Me.txtClue)
         Me.Clues.Name = "Clues"
         Me.Clues.Text = "Clues"
         '
@@ -77,6 +79,12 @@ Partial Class frmMain
         Me.lbClues.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lbClues.Name = "lbClues"
         Me.lbClues.TabIndex = 0
+        '
+        'txtClue
+        '
+        Me.txtClue.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.txtClue.Name = "txtClue"
+        Me.txtClue.TabIndex = 1
         '
         'Results
         '
@@ -114,6 +122,7 @@ Partial Class frmMain
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents Clues As System.Windows.Forms.TabPage
     Friend WithEvents lbClues As System.Windows.Forms.ListBox
+    Friend WithEvents txtClue As System.Windows.Forms.TextBox
     Friend WithEvents Results As System.Windows.Forms.TabPage
     Friend WithEvents lbResults As System.Windows.Forms.ListBox
 

@@ -7,13 +7,20 @@ Public Class frmMain
     Public BatchP As New Stack
     ''' <summary>False until a grid is made or opened: only the Files icons are offered.</summary>
     Private HasGrid As Boolean = False
+    ''' <summary>cNum, cAD and cClue of each line of lbClues.</summary>
+    Private ClueRows As New List(Of Object())
+    ''' <summary>The square last clicked, so that a second click turns the entry's direction.</summary>
+    Private LastX As Integer = -1, LastY As Integer = -1
 
     ''' <summary>
     ''' The toolbar: the index of each icon that has a job, and its tooltip. Each button is named
     ''' "B" and the index and takes the image of that index from il1.
     ''' </summary>
-    Private ReadOnly Icons() As String = {"01 New grid", "02 Open a grid to set", "03 Open a grid to solve", _
-        "04 Delete grids", "06 Dictionary", "09 Options", "10 Exit"}
+    Private ReadOnly Icons() As String = {"00 Save", "01 New grid", "02 Open a grid to set", "03 Open a grid to solve", _
+        "04 Delete grids", "06 Dictionary", "09 Options", "10 Exit", "11 Fill the rest with blocks", "14 Block", _
+        "15 Bar on the right", "16 Bar at the bottom", "17 Bars right and bottom", "20 Remove block", _
+        "21 Remove bar on the right", "22 Remove bar at the bottom", "23 Remove bars right and bottom", _
+        "26 Write the clue text", "27 Puzzle info", "28 Number the grid", "35 Clear the grid"}
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim Path As String = ModuleXgrid.FindFolder("accessdb")
@@ -65,13 +72,47 @@ Public Class frmMain
             andSet(Files, IIf(curGrid.gStyle = GridStyle.Bars, MELVOFENBars, MELVOFENBlock))
         End If
         If HasGrid And curGrid.GridIsFull Then andSet(CurSet, IIf(Setting, SetFullSetting, SetFullSolving))
+        ' Numbering marks the grid's row, so it is offered once the grid is saved.
         For Each b As ToolStripItem In ToolStrip1.Items
-            b.Enabled = CurSet(CInt(b.Name.Substring(1)))
+            b.Enabled = CurSet(CInt(b.Name.Substring(1))) And Not (b.Name = "B28" And curGrid.GridNum = 0)
         Next
     End Sub
 
     Private Sub Icon_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         CurOpt = sender.Name
+        With curGrid
+            Select Case CurOpt
+                Case "B00" : ShowOver(frmSave)
+                Case "B11" : .FillRestBlocks()
+                Case "B14" : .FillBlock()
+                Case "B15" : .AddBar(EndWords.BarVert)
+                Case "B16" : .AddBar(EndWords.BarHoriz)
+                Case "B17" : .AddBar(EndWords.BarBoth)
+                Case "B20" : .DelBlock()
+                Case "B21" : .DelBar(EndWords.BarVert)
+                Case "B22" : .DelBar(EndWords.BarHoriz)
+                Case "B23" : .DelBar(EndWords.BarBoth)
+                Case "B26" : WriteClue()
+                Case "B27"
+                    If .Setting Then
+                        .Title = InputBox("Title", "Puzzle info", .Title)
+                        .Preamble = InputBox("Preamble", "Puzzle info", .Preamble)
+                        .NeedSave = True
+                    Else
+                        MessageBox.Show(.Preamble, .Title)
+                    End If
+                Case "B28"
+                    .NumberGrid()
+                    .Clues = True
+                    ListClues()
+                Case "B35"
+                    .ClearGrid()
+                    .GridIsFull = False
+                    .Clues = False
+                    ShowGrid()
+            End Select
+        End With
+        SetIcons()
         Select Case CurOpt
             Case "B01"
                 ShowOver(frmGridType)
@@ -125,6 +166,55 @@ Public Class frmMain
         ListClues()
     End Sub
 
+    ''' <summary>
+    ''' A click puts the cursor on the square, where it flashes. Once the grid is numbered the
+    ''' entry through the square is highlighted, across or down; a second click on a square in
+    ''' both turns the direction.
+    ''' </summary>
+    Private Sub curGrid_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles curGrid.MouseClick
+        With curGrid
+            If .CurX < 0 Then Exit Sub
+            .Focus()
+            If .Clues Then
+                Dim x As Integer = .CurX, y As Integer = .CurY
+                If .IsInBoth() And x = LastX And y = LastY Then
+                    .CurClueDir = IIf(.CurClueDir = Direction.Across, Direction.Down, Direction.Across)
+                ElseIf .IsInAcross() Then
+                    .CurClueDir = Direction.Across
+                ElseIf .IsInDown() Then
+                    .CurClueDir = Direction.Down
+                End If
+                LastX = x
+                LastY = y
+                If .CurClueDir = Direction.Across Then .CurClue = .FindClueNumAcross() Else .CurClue = .FindClueNumDown()
+                If .gStyle = GridStyle.BlocksAlpha Then .HiLightClueAlpha() Else .HiLightClue()
+            End If
+            .Timer1.Enabled = True
+        End With
+    End Sub
+
+    ''' <summary>A typed letter is written at the cursor, which moves on along the entry.</summary>
+    Private Sub curGrid_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles curGrid.KeyPress
+        With curGrid
+            If Not Char.IsLetter(e.KeyChar) Or .CurX < 0 Then Exit Sub
+            .Timer1.Enabled = False
+            .DelHiLight()
+            .RePaint()
+            .AddLetter(UCase(e.KeyChar))
+            If .CurClueDir = Direction.Across And .CurX < .sqAcross - 1 Then .CurX += 1
+            If .CurClueDir = Direction.Down And .CurY < .sqDown - 1 Then .CurY += 1
+            .Timer1.Enabled = True
+        End With
+        SetIcons()
+    End Sub
+
+    Private Sub curGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles curGrid.KeyDown
+        If (e.KeyCode = Keys.Back Or e.KeyCode = Keys.Delete) And curGrid.CurX >= 0 Then
+            curGrid.DelLetter()
+            SetIcons()
+        End If
+    End Sub
+
     Private Function OpenQuery(ByVal Sql As String, ByVal Value As Integer) As DAO.Recordset
         Dim Query As DAO.QueryDef = cDB.CreateQueryDef("", "PARAMETERS pValue Long; " & Sql)
         Query.Parameters("pValue").Value = Value
@@ -150,15 +240,37 @@ Public Class frmMain
     ''' <summary>Lists the grid's clue rows, across then down, on the Clues tab.</summary>
     Public Sub ListClues()
         lbClues.Items.Clear()
-        If curGrid.gStyle = GridStyle.BlocksAlpha Then
-            MySet = OpenQuery("SELECT cLetter, cAD, cClue FROM AlphaClues WHERE cXword=pValue ORDER BY cAD, cLetter", curGrid.GridNum)
-        Else
-            MySet = OpenQuery("SELECT cNum, cAD, cClue FROM Clues WHERE cXword=pValue ORDER BY cAD, cNum", curGrid.GridNum)
-        End If
+        ClueRows.Clear()
+        MySet = OpenQuery("SELECT cNum, cAD, cClue FROM " & ClueTable() & " WHERE cXword=pValue ORDER BY cAD, cNum", curGrid.GridNum)
         Do Until MySet.EOF
-            lbClues.Items.Add(MySet.Fields(0).Value & " " & MySet.Fields(1).Value & "  " & MySet.Fields(2).Value)
+            ClueRows.Add(New Object() {MySet.Fields("cNum").Value, MySet.Fields("cAD").Value, MySet.Fields("cClue").Value & ""})
+            lbClues.Items.Add(IIf(ClueTable() = "Clues", MySet.Fields("cNum").Value & " ", "") & MySet.Fields("cAD").Value & "  " & MySet.Fields("cClue").Value)
             MySet.MoveNext()
         Loop
+    End Sub
+
+    ''' <summary>The clue rows' table: AlphaClues for alphabetic grids.</summary>
+    Private Function ClueTable() As String
+        Return IIf(curGrid.gStyle = GridStyle.BlocksAlpha, "AlphaClues", "Clues")
+    End Function
+
+    Private Sub lbClues_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbClues.SelectedIndexChanged
+        If lbClues.SelectedIndex >= 0 Then txtClue.Text = ClueRows(lbClues.SelectedIndex)(2)
+    End Sub
+
+    ''' <summary>The pen: the text under the Clues list becomes the selected clue's text.</summary>
+    Private Sub WriteClue()
+        Dim i As Integer = lbClues.SelectedIndex
+        If i < 0 Then Exit Sub
+        Dim qd As DAO.QueryDef = cDB.CreateQueryDef("", "PARAMETERS pClue Text, pXword Long, pAD Text, pNum Long; UPDATE " & _
+            ClueTable() & " SET cClue=pClue WHERE cXword=pXword AND cAD=pAD AND cNum=pNum")
+        qd.Parameters("pClue").Value = txtClue.Text
+        qd.Parameters("pXword").Value = curGrid.GridNum
+        qd.Parameters("pAD").Value = ClueRows(i)(1)
+        qd.Parameters("pNum").Value = ClueRows(i)(0)
+        qd.Execute()
+        ListClues()
+        lbClues.SelectedIndex = i
     End Sub
 
     ''' <summary>Sizes the control to the grid, clears it and draws the grid.</summary>
