@@ -89,7 +89,6 @@ Namespace DAO
             For Each v As Object In Values
                 If v Is Nothing Then v = DBNull.Value
                 If TypeOf v Is [Enum] Then v = Convert.ToInt32(v)
-                If TypeOf v Is Char Then v = If(CChar(v) = Nothing, CObj(DBNull.Value), CStr(v))
                 Cmd.Parameters.Add(New OdbcParameter("", v))
             Next
             Return Cmd

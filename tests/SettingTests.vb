@@ -4,7 +4,7 @@ Imports WindowsControlLibrary1.XGrid
 ''' <summary>Setting a grid in the main window: drawing, editing, numbering, clues, saving and opening.</summary>
 Public Class SettingTests
     ''' <summary>A new 9 by 9 grid of that style, with symmetry.</summary>
-    Private Shared Function NewGrid(Optional ByVal Bars As Boolean = False, Optional ByVal Symmetry As Boolean = True) As frmMain
+    Public Shared Function NewGrid(Optional ByVal Bars As Boolean = False, Optional ByVal Symmetry As Boolean = True) As frmMain
         Dim f As frmMain = Start()
         OnDialog(Of frmGridType)(Sub(d)
                                      d.optBars.Checked = Bars
@@ -18,7 +18,7 @@ Public Class SettingTests
     End Function
 
     ''' <summary>A blocks grid with a block at (0,4) and (8,4), filled row by row by typing.</summary>
-    Private Shared Function FullGrid() As frmMain
+    Public Shared Function FullGrid() As frmMain
         Dim f As frmMain = NewGrid()
         ClickSquare(f, 0, 4)
         Click(f, 14)
@@ -30,7 +30,7 @@ Public Class SettingTests
         Return f
     End Function
 
-    Private Shared Sub Save(ByVal f As frmMain, ByVal Name As String, Optional ByVal AddNew As Boolean = False)
+    Public Shared Sub Save(ByVal f As frmMain, ByVal Name As String, Optional ByVal AddNew As Boolean = False)
         OnDialog(Of frmSave)(Sub(d)
                                  If AddNew Then d.cmdAddNew.PerformClick()
                                  For Each r As DataGridViewRow In d.GridDataGridView.Rows

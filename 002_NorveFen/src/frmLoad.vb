@@ -82,6 +82,31 @@ Public Class frmLoad
             End If
             .GridNum = GridDataGridView.Rows(i).Cells("gXword").Value
 
+            ' The picked row's dimensions and settings are copied into curGrid first; the copy
+            ' paths below build their new grid from them.
+            .gStyle = GridDataGridView.Rows(i).Cells("gType").Value
+
+            If Not IsDBNull(GridDataGridView.Rows(i).Cells("gPreamble").Value) Then
+                .Preamble = GridDataGridView.Rows(i).Cells("gPreamble").Value
+            End If
+            .Score = GridDataGridView.Rows(i).Cells("gScore").Value
+            .sqAcross = GridDataGridView.Rows(i).Cells("gX").Value
+            .sqDown = GridDataGridView.Rows(i).Cells("gY").Value
+            .Symmetry = GridDataGridView.Rows(i).Cells("gSymmetry").Value
+            .Title = GridDataGridView.Rows(i).Cells("gTitle").Value
+            .Clues = GridDataGridView.Rows(i).Cells("gClues").Value
+            ' The grid array is resized to the row's dimensions, so any squares from the
+            ' previous grid are dropped.
+            ReDim .sqGrid(.sqDown, .sqAcross)
+            If .sqAcross <= 20 Then
+                .SqHeight = 32
+                .SqWidth = 32
+            Else
+                .SqHeight = 24
+                .SqWidth = 24
+            End If
+            .GridIsFull = GridDataGridView.Rows(i).Cells("gIsFull").Value
+
             ' Skeleton takes precedence if both skeleton and number puzzle are ticked.
             If cbSkeleton.Checked Then
                 If optNum0.Checked Then
@@ -113,31 +138,6 @@ Public Class frmLoad
                 Call CopyLettersNP()
                 frmMain.curGrid.GridNum = NextGrid
                 Call frmMain.UpdateNext()
-            Else
-                ' Only the plain load copies the row's dimensions and settings into curGrid. The
-                ' copy paths rely on the values curGrid already holds.
-                .gStyle = GridDataGridView.Rows(i).Cells("gType").Value
-
-                If Not IsDBNull(GridDataGridView.Rows(i).Cells("gPreamble").Value) Then
-                    .Preamble = GridDataGridView.Rows(i).Cells("gPreamble").Value
-                End If
-                .Score = GridDataGridView.Rows(i).Cells("gScore").Value
-                .sqAcross = GridDataGridView.Rows(i).Cells("gX").Value
-                .sqDown = GridDataGridView.Rows(i).Cells("gY").Value
-                .Symmetry = GridDataGridView.Rows(i).Cells("gSymmetry").Value
-                .Title = GridDataGridView.Rows(i).Cells("gTitle").Value
-                .Clues = GridDataGridView.Rows(i).Cells("gClues").Value
-                ' The grid array is resized to the row's dimensions, so any squares from the
-                ' previous grid are dropped.
-                ReDim .sqGrid(.sqDown, .sqAcross)
-                If .sqAcross <= 20 Then
-                    .SqHeight = 32
-                    .SqWidth = 32
-                Else
-                    .SqHeight = 24
-                    .SqWidth = 24
-                End If
-                .GridIsFull = GridDataGridView.Rows(i).Cells("gIsFull").Value
             End If
         End With
 

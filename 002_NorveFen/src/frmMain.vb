@@ -17,7 +17,8 @@ Public Class frmMain
     ''' "B" and the index and takes the image of that index from il1.
     ''' </summary>
     Private ReadOnly Icons() As String = {"00 Save", "01 New grid", "02 Open a grid to set", "03 Open a grid to solve", _
-        "04 Delete grids", "06 Dictionary", "09 Options", "10 Exit", "11 Fill the rest with blocks", "14 Block", _
+        "04 Delete grids", "06 Dictionary", "08 Clear the solution", "09 Options", "10 Exit", "11 Fill the rest with blocks", _
+        "13 Anagrams", "14 Block", "24 Pattern search", _
         "15 Bar on the right", "16 Bar at the bottom", "17 Bars right and bottom", "20 Remove block", _
         "21 Remove bar on the right", "22 Remove bar at the bottom", "23 Remove bars right and bottom", _
         "26 Write the clue text", "27 Puzzle info", "28 Number the grid", "35 Clear the grid"}
@@ -92,6 +93,19 @@ Public Class frmMain
                 Case "B21" : .DelBar(EndWords.BarVert)
                 Case "B22" : .DelBar(EndWords.BarHoriz)
                 Case "B23" : .DelBar(EndWords.BarBoth)
+                Case "B08"
+                    .ClearSolution()
+                    ShowGrid()
+                Case "B13", "B24"
+                    ' Both work on the highlighted entry from its first square; an anagram
+                    ' chosen is written there.
+                    Dim x As Integer = .CurX, y As Integer = .CurY
+                    If .Clues Then ToEntryStart()
+                    Anag = ""
+                    ShowOver(IIf(CurOpt = "B13", frmAnagrams, frmSearch))
+                    If Anag <> "" Then .PaintWord(Anag)
+                    .CurX = x
+                    .CurY = y
                 Case "B26" : WriteClue()
                 Case "B27"
                     If .Setting Then
@@ -154,6 +168,7 @@ Public Class frmMain
         Dim WasNeedSave As Boolean = curGrid.NeedSave
         curGrid.Setting = ToSet
         curGrid.NeedSave = False
+        NumBlocks = -1
         ShowOver(frmLoad)
         If Not curGrid.NeedSave Then
             curGrid.Setting = WasSetting
@@ -161,6 +176,8 @@ Public Class frmMain
             Exit Sub
         End If
         ReadLetters()
+        ' frmLoad sets NumBlocks only when it makes a new skeleton.
+        If NumBlocks >= 0 Then ShowSkeleton()
         HasGrid = True
         ShowGrid()
         ListClues()
@@ -187,10 +204,17 @@ Public Class frmMain
                 LastX = x
                 LastY = y
                 If .CurClueDir = Direction.Across Then .CurClue = .FindClueNumAcross() Else .CurClue = .FindClueNumDown()
-                If .gStyle = GridStyle.BlocksAlpha Then .HiLightClueAlpha() Else .HiLightClue()
+                ToEntryStart()
+                .CurX = x
+                .CurY = y
             End If
             .Timer1.Enabled = True
         End With
+    End Sub
+
+    ''' <summary>Highlights the current entry, which puts the cursor on its first square.</summary>
+    Private Sub ToEntryStart()
+        If curGrid.gStyle = GridStyle.BlocksAlpha Then curGrid.HiLightClueAlpha() Else curGrid.HiLightClue()
     End Sub
 
     ''' <summary>A typed letter is written at the cursor, which moves on along the entry.</summary>
@@ -235,6 +259,70 @@ Public Class frmMain
             End With
             MySet.MoveNext()
         Loop
+    End Sub
+
+    ''' <summary>
+    ''' A new skeleton shows the solver NumBlocks of its blocks and NumNumbers of its numbers,
+    ''' picked at random, and stores which in its Letters rows. The other blocks are not drawn
+    ''' until the solver places them.
+    ''' </summary>
+    Private Sub ShowSkeleton()
+        Dim Blocks As New List(Of Point), Numbers As New List(Of Point)
+        With curGrid
+            For y As Integer = 0 To .sqDown - 1
+                For x As Integer = 0 To .sqAcross - 1
+                    If .sqGrid(y, x).EndOf = EndWords.Block Then
+                        .sqGrid(y, x).EndOf = EndWords.BlockNotShown
+                        Blocks.Add(New Point(x, y))
+                    End If
+                    If .sqGrid(y, x).ClueNum > 0 Then Numbers.Add(New Point(x, y))
+                Next
+            Next
+            Randomize()
+            For i As Integer = 1 To Math.Min(NumBlocks, Blocks.Count)
+                Dim p As Point = Blocks(Int(Rnd() * Blocks.Count))
+                Blocks.Remove(p)
+                .sqGrid(p.Y, p.X).EndOf = EndWords.Block
+                .sqGrid(p.Y, p.X).BlockShown = True
+            Next
+            For i As Integer = 1 To Math.Min(NumNumbers, Numbers.Count)
+                Dim p As Point = Numbers(Int(Rnd() * Numbers.Count))
+                Numbers.Remove(p)
+                .sqGrid(p.Y, p.X).NumShown = True
+            Next
+            Dim qd As DAO.QueryDef = cDB.CreateQueryDef("", "PARAMETERS pBlock Long, pBlockShown Bit, pNumShown Bit, pXword Long, pY Long, pX Long; " & _
+                "UPDATE Letters SET lBlock=pBlock, lBlockShown=pBlockShown, lNumShown=pNumShown WHERE lXword=pXword AND lY=pY AND lX=pX")
+            For y As Integer = 0 To .sqDown - 1
+                For x As Integer = 0 To .sqAcross - 1
+                    qd.Parameters("pBlock").Value = .sqGrid(y, x).EndOf
+                    qd.Parameters("pBlockShown").Value = .sqGrid(y, x).BlockShown
+                    qd.Parameters("pNumShown").Value = .sqGrid(y, x).NumShown
+                    qd.Parameters("pXword").Value = .GridNum
+                    qd.Parameters("pY").Value = y
+                    qd.Parameters("pX").Value = x
+                    qd.Execute()
+                Next
+            Next
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' A double-clicked search result is written where the search was made, a phrase without its
+    ''' spaces.
+    ''' </summary>
+    Private Sub lbResults_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbResults.DoubleClick
+        If lbResults.SelectedIndex < 0 Then Exit Sub
+        Dim Word As String = StripSpaces(lbResults.SelectedItem)
+        With curGrid
+            .CurX = SearchX
+            .CurY = SearchY
+            .CurClueDir = SearchDir
+            .CurClueLen = Len(Word)
+            .PaintWord(Word)
+            .CurX = SearchX
+            .CurY = SearchY
+        End With
+        SetIcons()
     End Sub
 
     ''' <summary>Lists the grid's clue rows, across then down, on the Clues tab.</summary>

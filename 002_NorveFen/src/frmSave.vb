@@ -164,7 +164,8 @@ Public Class frmSave
     ''' <summary>
     ''' Writes every square of the grid to Letters, in place of the old rows, under the number of
     ''' the grid being saved: NextGrid for a grid never saved (GridNum 0), which then takes that
-    ''' number, and for the row "Add New Record" added; else GridNum.
+    ''' number, and for the row "Add New Record" added; else GridNum. An empty square's letter and
+    ''' answer are stored as "", as the copies of frmLoad store them.
     ''' </summary>
     Public Sub WriteLetters()
         Dim qd As DAO.QueryDef
@@ -183,10 +184,10 @@ Public Class frmSave
                     rsLetters.Fields("lXword").Value = qd.Parameters("pXword").Value
                     rsLetters.Fields("lY").Value = y
                     rsLetters.Fields("lX").Value = x
-                    rsLetters.Fields("lLetter").Value = .sqGrid(y, x).Letter
+                    rsLetters.Fields("lLetter").Value = IIf(.sqGrid(y, x).Letter = Nothing, "", .sqGrid(y, x).Letter)
                     rsLetters.Fields("lNum").Value = .sqGrid(y, x).ClueNum
                     rsLetters.Fields("lBlock").Value = .sqGrid(y, x).EndOf
-                    rsLetters.Fields("lSolved").Value = .sqGrid(y, x).Answer
+                    rsLetters.Fields("lSolved").Value = IIf(.sqGrid(y, x).Answer = Nothing, "", .sqGrid(y, x).Answer)
                     rsLetters.Fields("lBlockShown").Value = .sqGrid(y, x).BlockShown
                     rsLetters.Fields("lNumShown").Value = .sqGrid(y, x).NumShown
                     rsLetters.Update()
