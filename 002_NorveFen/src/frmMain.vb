@@ -17,10 +17,10 @@ Public Class frmMain
     ''' "B" and the index and takes the image of that index from il1.
     ''' </summary>
     Private ReadOnly Icons() As String = {"00 Save", "01 New grid", "02 Open a grid to set", "03 Open a grid to solve", _
-        "04 Delete grids", "06 Dictionary", "08 Clear the solution", "09 Options", "10 Exit", "11 Fill the rest with blocks", _
-        "13 Anagrams", "14 Block", "24 Pattern search", _
-        "15 Bar on the right", "16 Bar at the bottom", "17 Bars right and bottom", "20 Remove block", _
-        "21 Remove bar on the right", "22 Remove bar at the bottom", "23 Remove bars right and bottom", _
+        "04 Delete grids", "05 Batch print", "06 Dictionary", "07 Print", "08 Clear the solution", "09 Options", "10 Exit", _
+        "11 Fill the rest with blocks", "13 Anagrams", "14 Block", "15 Bar on the right", "16 Bar at the bottom", _
+        "17 Bars right and bottom", "19 Help", "20 Remove block", "21 Remove bar on the right", _
+        "22 Remove bar at the bottom", "23 Remove bars right and bottom", "24 Pattern search", _
         "26 Write the clue text", "27 Puzzle info", "28 Number the grid", "35 Clear the grid"}
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -34,6 +34,7 @@ Public Class frmMain
         wDB = DAODBEngine_definst.OpenDatabase(Path & "\XWordDotNet\Words.mdb", False, False, ";PWD=YOUR_DB_PASSWORD;")
         pDB = DAODBEngine_definst.OpenDatabase(Path & "\XWordDotNet\Phrases.mdb", False, False, ";PWD=YOUR_DB_PASSWORD;")
         cDB = DAODBEngine_definst.OpenDatabase(Path & "\XWordDotNet\Xword2003.mdb", False, False, ";PWD=YOUR_DB_PASSWORD;")
+        HelpName = Path & "\XWordDotNet\NorveFen.chm"
 
         ' The grid gets pens and brushes of its own, since frmOptions changes their Color and the
         ' control's defaults are shared system brushes.
@@ -93,6 +94,15 @@ Public Class frmMain
                 Case "B21" : .DelBar(EndWords.BarVert)
                 Case "B22" : .DelBar(EndWords.BarHoriz)
                 Case "B23" : .DelBar(EndWords.BarBoth)
+                Case "B05"
+                    ShowOver(frmBatchPrint)
+                    Dim Grids As New List(Of XGrid)
+                    For Each Num As Integer In BatchP
+                        Grids.Add(LoadGrid(Num))
+                    Next
+                    If Grids.Count > 0 Then PrintGrids(Grids)
+                Case "B07" : PrintGrids(New List(Of XGrid)(New XGrid() {curGrid}))
+                Case "B19" : ShowHtmlHelp(HelpName, HelpStr)
                 Case "B08"
                     .ClearSolution()
                     ShowGrid()
@@ -175,7 +185,7 @@ Public Class frmMain
             curGrid.NeedSave = WasNeedSave
             Exit Sub
         End If
-        ReadLetters()
+        ReadLetters(curGrid)
         ' frmLoad sets NumBlocks only when it makes a new skeleton.
         If NumBlocks >= 0 Then ShowSkeleton()
         HasGrid = True
@@ -245,11 +255,11 @@ Public Class frmMain
         Return Query.OpenRecordset()
     End Function
 
-    ''' <summary>Reads the Letters rows of curGrid.GridNum into curGrid.sqGrid.</summary>
-    Public Sub ReadLetters()
-        MySet = OpenQuery("SELECT * FROM Letters WHERE lXword=pValue", curGrid.GridNum)
+    ''' <summary>Reads the Letters rows of the grid's GridNum into its sqGrid.</summary>
+    Public Sub ReadLetters(ByVal g As XGrid)
+        MySet = OpenQuery("SELECT * FROM Letters WHERE lXword=pValue", g.GridNum)
         Do Until MySet.EOF
-            With curGrid.sqGrid(MySet.Fields("lY").Value, MySet.Fields("lX").Value)
+            With g.sqGrid(MySet.Fields("lY").Value, MySet.Fields("lX").Value)
                 .Letter = MySet.Fields("lLetter").Value & ""
                 .Answer = MySet.Fields("lSolved").Value & ""
                 .EndOf = Val(MySet.Fields("lBlock").Value & "")
@@ -328,18 +338,25 @@ Public Class frmMain
     ''' <summary>Lists the grid's clue rows, across then down, on the Clues tab.</summary>
     Public Sub ListClues()
         lbClues.Items.Clear()
-        ClueRows.Clear()
-        MySet = OpenQuery("SELECT cNum, cAD, cClue FROM " & ClueTable() & " WHERE cXword=pValue ORDER BY cAD, cNum", curGrid.GridNum)
-        Do Until MySet.EOF
-            ClueRows.Add(New Object() {MySet.Fields("cNum").Value, MySet.Fields("cAD").Value, MySet.Fields("cClue").Value & ""})
-            lbClues.Items.Add(IIf(ClueTable() = "Clues", MySet.Fields("cNum").Value & " ", "") & MySet.Fields("cAD").Value & "  " & MySet.Fields("cClue").Value)
-            MySet.MoveNext()
-        Loop
+        ClueRows = ReadClues(curGrid)
+        For Each c As Object() In ClueRows
+            lbClues.Items.Add(IIf(ClueTable(curGrid) = "Clues", c(0) & " ", "") & c(1) & "  " & c(2))
+        Next
     End Sub
 
+    ''' <summary>The grid's clue rows, across then down: cNum, cAD and cClue of each.</summary>
+    Private Function ReadClues(ByVal g As XGrid) As List(Of Object())
+        ReadClues = New List(Of Object())
+        MySet = OpenQuery("SELECT cNum, cAD, cClue FROM " & ClueTable(g) & " WHERE cXword=pValue ORDER BY cAD, cNum", g.GridNum)
+        Do Until MySet.EOF
+            ReadClues.Add(New Object() {MySet.Fields("cNum").Value, MySet.Fields("cAD").Value, MySet.Fields("cClue").Value & ""})
+            MySet.MoveNext()
+        Loop
+    End Function
+
     ''' <summary>The clue rows' table: AlphaClues for alphabetic grids.</summary>
-    Private Function ClueTable() As String
-        Return IIf(curGrid.gStyle = GridStyle.BlocksAlpha, "AlphaClues", "Clues")
+    Private Function ClueTable(ByVal g As XGrid) As String
+        Return IIf(g.gStyle = GridStyle.BlocksAlpha, "AlphaClues", "Clues")
     End Function
 
     Private Sub lbClues_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbClues.SelectedIndexChanged
@@ -351,7 +368,7 @@ Public Class frmMain
         Dim i As Integer = lbClues.SelectedIndex
         If i < 0 Then Exit Sub
         Dim qd As DAO.QueryDef = cDB.CreateQueryDef("", "PARAMETERS pClue Text, pXword Long, pAD Text, pNum Long; UPDATE " & _
-            ClueTable() & " SET cClue=pClue WHERE cXword=pXword AND cAD=pAD AND cNum=pNum")
+            ClueTable(curGrid) & " SET cClue=pClue WHERE cXword=pXword AND cAD=pAD AND cNum=pNum")
         qd.Parameters("pClue").Value = txtClue.Text
         qd.Parameters("pXword").Value = curGrid.GridNum
         qd.Parameters("pAD").Value = ClueRows(i)(1)
@@ -393,6 +410,89 @@ Public Class frmMain
     ''' <summary>XGrid keeps nothing on screen, so a repaint draws the grid again.</summary>
     Private Sub curGrid_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles curGrid.Paint
         If HasGrid Then DrawGrid()
+    End Sub
+
+    Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then ShowHtmlHelp(HelpName, HelpStr)
+    End Sub
+
+    ''' <summary>A grid read from the database, its Grid row and its Letters rows, for printing.</summary>
+    Private Function LoadGrid(ByVal Num As Integer) As XGrid
+        Dim g As New XGrid
+        MySet = OpenQuery("SELECT * FROM Grid WHERE gXword=pValue", Num)
+        g.GridNum = Num
+        g.sqAcross = MySet.Fields("gX").Value
+        g.sqDown = MySet.Fields("gY").Value
+        g.gStyle = MySet.Fields("gType").Value
+        g.Title = MySet.Fields("gTitle").Value & ""
+        g.Preamble = MySet.Fields("gPreamble").Value & ""
+        g.Setting = curGrid.Setting
+        ReDim g.sqGrid(g.sqDown, g.sqAcross)
+        ReadLetters(g)
+        Return g
+    End Function
+
+    ''' <summary>The grids being printed, one a page, and the index of the next page.</summary>
+    Private Pages As List(Of XGrid)
+    Private PageNum As Integer
+
+    ''' <summary>Shows the pages of the grids in the print preview.</summary>
+    Private Sub PrintGrids(ByVal Grids As List(Of XGrid))
+        Dim Doc As New Printing.PrintDocument
+        Pages = Grids
+        AddHandler Doc.BeginPrint, Sub() PageNum = 0
+        AddHandler Doc.PrintPage, AddressOf PrintPage
+        ppr = New PrintPreview5.Preview
+        ppr.Document = Doc
+        ShowOver(ppr)
+    End Sub
+
+    ''' <summary>
+    ''' A page: the title and preamble, the grid drawn from its squares (blocks, bars, numbers,
+    ''' and the letters while setting or the answers while solving), then its clues, across
+    ''' beside down.
+    ''' </summary>
+    Private Sub PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+        Dim g As XGrid = Pages(PageNum)
+        Dim r As Rectangle = e.MarginBounds
+        Dim TitleFont As New Font("Arial", 14, FontStyle.Bold), TextFont As New Font("Arial", 9), NumFont As New Font("Arial", 6)
+        Dim y As Integer = r.Top
+        e.Graphics.DrawString(g.Title, TitleFont, Brushes.Black, r.Left, y)
+        y += TitleFont.GetHeight(e.Graphics) + 4
+        e.Graphics.DrawString(g.Preamble, TextFont, Brushes.Black, New RectangleF(r.Left, y, r.Width, r.Height))
+        y += e.Graphics.MeasureString(g.Preamble, TextFont, r.Width).Height + 8
+        Dim Sq As Integer = Math.Min(24, r.Width \ g.sqAcross)
+        For i As Integer = 0 To g.sqDown - 1
+            For i2 As Integer = 0 To g.sqAcross - 1
+                Dim Box As New Rectangle(r.Left + i2 * Sq, y + i * Sq, Sq, Sq)
+                With g.sqGrid(i, i2)
+                    If .EndOf = EndWords.Block Then e.Graphics.FillRectangle(Brushes.Black, Box)
+                    e.Graphics.DrawRectangle(Pens.Black, Box)
+                    If .EndOf = EndWords.BarVert Or .EndOf = EndWords.BarBoth Then e.Graphics.FillRectangle(Brushes.Black, Box.Right - 2, Box.Top, 3, Sq)
+                    If .EndOf = EndWords.BarHoriz Or .EndOf = EndWords.BarBoth Then e.Graphics.FillRectangle(Brushes.Black, Box.Left, Box.Bottom - 2, Sq, 3)
+                    If .ClueNum > 0 And (g.gStyle <> GridStyle.Skeleton Or .NumShown) Then
+                        e.Graphics.DrawString(.ClueNum, NumFont, Brushes.Black, Box.Left + 1, Box.Top)
+                    End If
+                    Dim Ltr As Char = IIf(g.Setting, .Letter, .Answer)
+                    If Ltr <> Nothing And .EndOf <> EndWords.Block Then
+                        e.Graphics.DrawString(Ltr, TextFont, Brushes.Black, Box.Left + Sq \ 3, Box.Top + Sq \ 3)
+                    End If
+                End With
+            Next
+        Next
+        y += g.sqDown * Sq + 12
+        Dim Col As Integer = r.Left
+        Dim Clues As List(Of Object()) = ReadClues(g)
+        For Each AD As String In New String() {"A", "D"}
+            Dim Lines As String = IIf(AD = "A", "Across", "Down")
+            For Each c As Object() In Clues
+                If c(1) = AD Then Lines &= vbCrLf & IIf(ClueTable(g) = "Clues", c(0) & " ", "") & c(2)
+            Next
+            e.Graphics.DrawString(Lines, TextFont, Brushes.Black, New RectangleF(Col, y, r.Width \ 2 - 8, r.Bottom - y))
+            Col += r.Width \ 2
+        Next
+        PageNum += 1
+        e.HasMorePages = PageNum < Pages.Count
     End Sub
 
     ''' <summary>NextGrid becomes one more than the highest grid number, and is stored in Control.</summary>
