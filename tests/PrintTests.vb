@@ -83,8 +83,7 @@ Public Class PrintTests
     Public Sub HelpCallsTheHtmlHelpOfWindows()
         Dim f As frmMain = Start()
         Assert.EndsWith("\XWordDotNet\NorveFen.chm", HTMLHelp.HelpName)
-        Dim ex As Exception = Record.Exception(Sub() Click(f, 19))
-        Assert.IsType(Of DllNotFoundException)(ex)
-        Assert.Contains("hhctrl.ocx", ex.Message)
+        Click(f, 19)
+        Assert.Equal("Help needs hhctrl.ocx, the HTML Help of Windows", Messages(0))
     End Sub
 End Class

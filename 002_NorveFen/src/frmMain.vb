@@ -102,7 +102,7 @@ Public Class frmMain
                     Next
                     If Grids.Count > 0 Then PrintGrids(Grids)
                 Case "B07" : PrintGrids(New List(Of XGrid)(New XGrid() {curGrid}))
-                Case "B19" : ShowHtmlHelp(HelpName, HelpStr)
+                Case "B19" : ShowHelp()
                 Case "B08"
                     .ClearSolution()
                     ShowGrid()
@@ -413,7 +413,19 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.F1 Then ShowHtmlHelp(HelpName, HelpStr)
+        If e.KeyCode = Keys.F1 Then ShowHelp()
+    End Sub
+
+    ''' <summary>
+    ''' Help is the HTML Help of Windows (hhctrl.ocx); where that DLL is missing the program says so
+    ''' and goes on.
+    ''' </summary>
+    Private Sub ShowHelp()
+        Try
+            ShowHtmlHelp(HelpName, HelpStr)
+        Catch ex As DllNotFoundException
+            MessageBox.Show("Help needs hhctrl.ocx, the HTML Help of Windows", "Crossword")
+        End Try
     End Sub
 
     ''' <summary>A grid read from the database, its Grid row and its Letters rows, for printing.</summary>
