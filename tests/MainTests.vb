@@ -136,6 +136,20 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub StartWithoutTheDatabaseFolderSaysSoAndCloses()
+        Start().Close()
+        Dim Empty As String = IO.Path.Combine(IO.Path.GetTempPath(), "xw" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Empty)
+        IO.Directory.SetCurrentDirectory(Empty)
+        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
+        Dim f As frmMain = Global.NorveFen.My.MyProject.Forms.frmMain
+        f.Show()
+        Application.DoEvents()
+        Assert.Equal("Missing folder 'accessdb' - Please reinstall", Messages(0))
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub ExitClosesTheProgram()
         Dim f As frmMain = Start()
         Click(f, 10)

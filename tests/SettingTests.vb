@@ -123,6 +123,22 @@ Public Class SettingTests
     End Sub
 
     <Fact>
+    Public Sub ArrowsMoveTheCursorAndBackspaceTakesTheLetterAway()
+        Dim f As frmMain = NewGrid()
+        ClickSquare(f, 2, 3)
+        Assert.True(f.curGrid.Timer1.Enabled)
+        Type(f, "Q")
+        Assert.Equal(4, f.curGrid.CurX)
+        CallPrivate(f.curGrid, "ProcessCmdKey", New Message(), Keys.Left)
+        CallPrivate(f.curGrid, "ProcessCmdKey", New Message(), Keys.Down)
+        Assert.Equal(3, f.curGrid.CurY)
+        CallPrivate(f.curGrid, "ProcessCmdKey", New Message(), Keys.Up)
+        Assert.Equal("Q"c, f.curGrid.sqGrid(2, 3).Letter)
+        CallPrivate(f.curGrid, "OnKeyDown", New KeyEventArgs(Keys.Back))
+        Assert.Equal(ChrW(0), f.curGrid.sqGrid(2, 3).Letter)
+    End Sub
+
+    <Fact>
     Public Sub BlocksFillAndClearFollowTheIconsOfTheMode()
         Dim f As frmMain = NewGrid()
         Assert.True(f.ToolStrip1.Items("B14").Enabled)

@@ -85,15 +85,18 @@ Public Class frmMain
         With curGrid
             Select Case CurOpt
                 Case "B00" : ShowOver(frmSave)
-                Case "B11" : .FillRestBlocks()
-                Case "B14" : .FillBlock()
-                Case "B15" : .AddBar(EndWords.BarVert)
-                Case "B16" : .AddBar(EndWords.BarHoriz)
-                Case "B17" : .AddBar(EndWords.BarBoth)
-                Case "B20" : .DelBlock()
-                Case "B21" : .DelBar(EndWords.BarVert)
-                Case "B22" : .DelBar(EndWords.BarHoriz)
-                Case "B23" : .DelBar(EndWords.BarBoth)
+                Case "B01"
+                    ShowOver(frmGridType)
+                    .Setting = True
+                    .GridIsFull = False
+                    .Clues = False
+                    .NeedSave = False
+                    HasGrid = True
+                    lbClues.Items.Clear()
+                    ShowGrid()
+                Case "B02" : OpenGrid(True)
+                Case "B03" : OpenGrid(False)
+                Case "B04" : ShowOver(frmDelete)
                 Case "B05"
                     ShowOver(frmBatchPrint)
                     Dim Grids As New List(Of XGrid)
@@ -101,11 +104,18 @@ Public Class frmMain
                         Grids.Add(LoadGrid(Num))
                     Next
                     If Grids.Count > 0 Then PrintGrids(Grids)
+                Case "B06" : ShowOver(frmDictionary)
                 Case "B07" : PrintGrids(New List(Of XGrid)(New XGrid() {curGrid}))
-                Case "B19" : ShowHelp()
                 Case "B08"
                     .ClearSolution()
                     ShowGrid()
+                Case "B09"
+                    ShowOver(frmOptions)
+                    .Invalidate()
+                Case "B10"
+                    Me.Close()
+                    Exit Sub
+                Case "B11" : .FillRestBlocks()
                 Case "B13", "B24"
                     ' Both work on the highlighted entry from its first square; an anagram
                     ' chosen is written there.
@@ -116,6 +126,15 @@ Public Class frmMain
                     If Anag <> "" Then .PaintWord(Anag)
                     .CurX = x
                     .CurY = y
+                Case "B14" : .FillBlock()
+                Case "B15" : .AddBar(EndWords.BarVert)
+                Case "B16" : .AddBar(EndWords.BarHoriz)
+                Case "B17" : .AddBar(EndWords.BarBoth)
+                Case "B19" : ShowHelp()
+                Case "B20" : .DelBlock()
+                Case "B21" : .DelBar(EndWords.BarVert)
+                Case "B22" : .DelBar(EndWords.BarHoriz)
+                Case "B23" : .DelBar(EndWords.BarBoth)
                 Case "B26" : WriteClue()
                 Case "B27"
                     If .Setting Then
@@ -137,27 +156,6 @@ Public Class frmMain
             End Select
         End With
         SetIcons()
-        Select Case CurOpt
-            Case "B01"
-                ShowOver(frmGridType)
-                With curGrid
-                    .Setting = True
-                    .GridIsFull = False
-                    .Clues = False
-                    .NeedSave = False
-                End With
-                HasGrid = True
-                lbClues.Items.Clear()
-                ShowGrid()
-            Case "B02" : OpenGrid(True)
-            Case "B03" : OpenGrid(False)
-            Case "B04" : ShowOver(frmDelete)
-            Case "B06" : ShowOver(frmDictionary)
-            Case "B09"
-                ShowOver(frmOptions)
-                curGrid.Invalidate()
-            Case "B10" : Me.Close()
-        End Select
     End Sub
 
     ''' <summary>
