@@ -51,6 +51,23 @@ Public Class XGridTests
     End Sub
 
     <Fact>
+    Public Sub AlphabeticGridWritesAlphaClueRowsByStartLetter()
+        NewFolder()
+        Query("INSERT INTO Grid (gXword, gX, gY, gType) VALUES (3, 5, 5, 2)")
+        Dim g As XGrid = NewGrid(XGrid.GridStyle.BlocksAlpha)
+        g.GridNum = 3
+        g.CurY = 0 : g.CurX = 2 : g.FillBlock()
+        Fill(g)
+        g.NumberGrid()
+        Dim Rows As DataTable = Query("SELECT cAD, cLetter, cClue, cLength FROM AlphaClues WHERE cXword=3 ORDER BY cNum")
+        Assert.Equal(12, Rows.Rows.Count)
+        Assert.Equal("A", Rows.Rows(0)("cAD"))
+        Assert.Equal("A", Rows.Rows(0)("cLetter"))
+        Assert.Equal("A (2)", Rows.Rows(0)("cClue"))
+        Assert.Equal(0, Query("SELECT * FROM Clues").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub BlockLandsOnItsMirrorSquare()
         Dim g As XGrid = NewGrid(XGrid.GridStyle.Blocks)
         g.CurY = 1 : g.CurX = 0 : g.FillBlock()
