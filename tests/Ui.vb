@@ -11,8 +11,10 @@ Public Module Ui
     Public Messages As New List(Of String)
     Private Answers As New Queue(Of DialogResult)
     Private Inputs As New Queue(Of String)
-    ''' <summary>Two timers, since Mono fires no timer again while its Tick runs: acts often open message boxes.</summary>
-    ''' Both are made anew by Start on the test's own thread, whose message loop runs them.
+    ''' <summary>
+    ''' Two timers, since Mono fires no timer again while its Tick runs and acts often open message
+    ''' boxes. Start makes both anew on the test's own thread, whose message loop runs them.
+    ''' </summary>
     Private WithEvents Ticker As Timer
     Private WithEvents MessageTicker As Timer
     Private Acts As New List(Of KeyValuePair(Of Type, Action(Of Form)))

@@ -126,6 +126,7 @@ Public Class frmMain
                     If Anag <> "" Then .PaintWord(Anag)
                     .CurX = x
                     .CurY = y
+                    ShowGrid()
                 Case "B14" : .FillBlock()
                 Case "B15" : .AddBar(EndWords.BarVert)
                 Case "B16" : .AddBar(EndWords.BarHoriz)
@@ -229,10 +230,11 @@ Public Class frmMain
     Private Sub curGrid_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles curGrid.KeyPress
         With curGrid
             If Not Char.IsLetter(e.KeyChar) Or .CurX < 0 Then Exit Sub
+            ' The square is blanked, takes the letter, then gets its number and bars back.
             .Timer1.Enabled = False
             .DelHiLight()
-            .RePaint()
             .AddLetter(UCase(e.KeyChar))
+            .RePaint()
             If .CurClueDir = Direction.Across And .CurX < .sqAcross - 1 Then .CurX += 1
             If .CurClueDir = Direction.Down And .CurY < .sqDown - 1 Then .CurY += 1
             .Timer1.Enabled = True
@@ -330,7 +332,7 @@ Public Class frmMain
             .CurX = SearchX
             .CurY = SearchY
         End With
-        SetIcons()
+        ShowGrid()
     End Sub
 
     ''' <summary>Lists the grid's clue rows, across then down, on the Clues tab.</summary>
