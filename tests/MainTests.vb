@@ -48,8 +48,7 @@ Public Class MainTests
                                  d.cmdSearch.PerformClick()
                                  d.txtName.Text = "beta"
                                  d.cmdSearch.PerformClick()
-                                 Dim Row As Rectangle = d.GridDataGridView.GetRowDisplayRectangle(d.GridDataGridView.SelectedRows(0).Index, False)
-                                 CallPrivate(d.GridDataGridView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Row.X + 5, Row.Y + 5, 0))
+                                 PickRow(d, d.GridDataGridView.SelectedRows(0).Index)
                              End Sub)
         Click(f, 2)
         Assert.Equal(2, Listed)
@@ -129,9 +128,7 @@ Public Class MainTests
         Assert.Equal(Color.Green.ToArgb(), f.curGrid.FillColour.Color.ToArgb())
         ' The next start applies them again.
         f.Close()
-        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
-        f = Global.NorveFen.My.MyProject.Forms.frmMain
-        f.Show()
+        f = Restart()
         Assert.Equal(Color.Blue.ToArgb(), f.curGrid.LineColour.Color.ToArgb())
     End Sub
 
@@ -141,10 +138,7 @@ Public Class MainTests
         Dim Empty As String = IO.Path.Combine(IO.Path.GetTempPath(), "xw" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Empty)
         IO.Directory.SetCurrentDirectory(Empty)
-        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
-        Dim f As frmMain = Global.NorveFen.My.MyProject.Forms.frmMain
-        f.Show()
-        Application.DoEvents()
+        Dim f As frmMain = Restart()
         Assert.Equal("Missing folder 'accessdb' - Please reinstall", Messages(0))
         Assert.True(f.IsDisposed)
     End Sub

@@ -88,12 +88,9 @@ Public Class SettingTests
         Assert.Equal("My title", Query("SELECT gTitle FROM Grid").Rows(0)(0))
 
         f.Close()
-        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
-        f = Global.NorveFen.My.MyProject.Forms.frmMain
-        f.Show()
+        f = Restart()
         OnDialog(Of frmLoad)(Sub(d)
-                                 Dim Row As Rectangle = d.GridDataGridView.GetRowDisplayRectangle(0, False)
-                                 CallPrivate(d.GridDataGridView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Row.X + 5, Row.Y + 5, 0))
+                                 PickRow(d, 0)
                              End Sub)
         Click(f, 2)
         Assert.Equal("Read this first", f.curGrid.Preamble)

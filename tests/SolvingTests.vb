@@ -14,8 +14,7 @@ Public Class SolvingTests
                                  d.optBlock0.Checked = True
                                  d.optNum4.Checked = True
                                  d.cbNumbers.Checked = Numbers
-                                 Dim Row As Rectangle = d.GridDataGridView.GetRowDisplayRectangle(0, False)
-                                 CallPrivate(d.GridDataGridView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Row.X + 5, Row.Y + 5, 0))
+                                 PickRow(d, 0)
                              End Sub)
         Click(f, 3)
         Return f

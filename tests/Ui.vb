@@ -24,15 +24,27 @@ Public Module Ui
         NewFolder()
         Messages.Clear()
         Answers.Clear()
-        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
-        Dim f As frmMain = Global.NorveFen.My.MyProject.Forms.frmMain
-        f.Show()
-        Application.DoEvents()
+        Dim f As frmMain = Restart()
         If Ticker IsNot Nothing Then Ticker.Dispose() : MessageTicker.Dispose()
         Ticker = New Timer With {.Interval = 30, .Enabled = True}
         MessageTicker = New Timer With {.Interval = 30, .Enabled = True}
         Return f
     End Function
+
+    ''' <summary>A new main window on the databases of the current folder, as the program starts.</summary>
+    Public Function Restart() As frmMain
+        Global.NorveFen.My.MyProject.Forms.frmMain = Nothing
+        Dim f As frmMain = Global.NorveFen.My.MyProject.Forms.frmMain
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Clicks the row header of frmLoad's row i, which picks that grid.</summary>
+    Public Sub PickRow(ByVal d As frmLoad, ByVal i As Integer)
+        Dim Row As Rectangle = d.GridDataGridView.GetRowDisplayRectangle(i, False)
+        CallPrivate(d.GridDataGridView, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, Row.X + 5, Row.Y + 5, 0))
+    End Sub
 
     ''' <summary>Answers the next message box with r.</summary>
     Public Sub Answer(ByVal r As DialogResult)

@@ -122,7 +122,7 @@ Public Class frmMain
                     Dim x As Integer = .CurX, y As Integer = .CurY
                     If .Clues Then ToEntryStart()
                     Anag = ""
-                    ShowOver(IIf(CurOpt = "B13", frmAnagrams, frmSearch))
+                    ShowOver(If(CurOpt = "B13", CType(frmAnagrams, Form), frmSearch))
                     If Anag <> "" Then .PaintWord(Anag)
                     .CurX = x
                     .CurY = y
