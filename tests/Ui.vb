@@ -24,6 +24,8 @@ Public Module Ui
         NewFolder()
         Messages.Clear()
         Answers.Clear()
+        Acts.Clear()
+        Failure = Nothing
         Dim f As frmMain = Restart()
         If Ticker IsNot Nothing Then Ticker.Dispose() : MessageTicker.Dispose()
         Ticker = New Timer With {.Interval = 30, .Enabled = True}
@@ -88,6 +90,8 @@ Public Module Ui
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
             If f.IsDisposed OrElse Not f.Visible Then Continue For
+            ' After a failed act, the dialogs still shown are closed, so that the test ends.
+            If Failure IsNot Nothing AndAlso TypeOf f IsNot frmMain Then f.Close() : Continue For
             Dim i As Integer = Acts.FindIndex(Function(a) a.Key Is f.GetType())
             If i >= 0 Then
                 Dim act As Action(Of Form) = Acts(i).Value
