@@ -100,7 +100,6 @@ Public Module Ui
                     act(f)
                 Catch ex As Exception
                     Failure = ex
-                    f.Close()
                 End Try
                 Exit Sub
             End If
