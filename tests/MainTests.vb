@@ -44,6 +44,8 @@ Public Class MainTests
         Dim Listed As Integer
         OnDialog(Of frmLoad)(Sub(d)
                                  Listed = d.GridDataGridView.Rows.Count
+                                 ' Mono lays the name box out 0 wide unless its hosted box keeps the width.
+                                 Assert.Equal(100, d.txtName.Width)
                                  d.txtName.Text = "gamma"
                                  d.cmdSearch.PerformClick()
                                  d.txtName.Text = "beta"

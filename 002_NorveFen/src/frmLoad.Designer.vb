@@ -205,6 +205,7 @@ Partial Class frmLoad
         '
         Me.txtName.Name = "txtName"
         Me.txtName.Size = New System.Drawing.Size(100, 25)
+        Me.txtName.TextBox.MinimumSize = Me.txtName.Size
         '
         'cmdSearch
         '
