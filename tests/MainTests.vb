@@ -123,6 +123,7 @@ Public Class MainTests
         OnDialog(Of frmOptions)(Sub(d)
                                     d.pbLine.BackColor = Color.Blue
                                     d.pbBlock.BackColor = Color.Green
+                                    d.fd.Font = New Font("DejaVu Sans", 16, FontStyle.Bold)
                                     d.cmdExit.PerformClick()
                                 End Sub)
         Click(f, 9)
@@ -132,6 +133,8 @@ Public Class MainTests
         f.Close()
         f = Restart()
         Assert.Equal(Color.Blue.ToArgb(), f.curGrid.LineColour.Color.ToArgb())
+        Assert.Equal(16.0F, f.curGrid.Font.SizeInPoints)
+        Assert.True(f.curGrid.Font.Bold)
     End Sub
 
     <Fact>

@@ -46,7 +46,9 @@ Public Class frmMain
             .HiLightColour = New SolidBrush(Color.FromArgb(MySet.Fields("HighlightColour").Value))
             .BackGroundColour = New SolidBrush(Color.FromArgb(MySet.Fields("sqColour").Value))
             .BackColor = .BackGroundColour.Color
-            .Font = New FontConverter().ConvertFromInvariantString(MySet.Fields("FontString").Value)
+            ' FontString is frmOptions' "name, size in points,style=Regular" or "...,style=Bold".
+            Dim FontParts() As String = Split(MySet.Fields("FontString").Value, ",")
+            .Font = New Font(Trim(FontParts(0)), CSng(Val(FontParts(1))), If(FontParts(2) = "style=Bold", FontStyle.Bold, FontStyle.Regular))
         End With
         NextGrid = MySet.Fields("NextGrid").Value
         SetArrays()
