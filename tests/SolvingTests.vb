@@ -115,9 +115,15 @@ Public Class SolvingTests
         ClickSquare(f, 1, 0)
         OnDialog(Of frmSearch)(Sub(d)
                                    d.optPhrases.Checked = True
-                                   d.cmdOK.PerformClick()
+                                   ' A phrase shorter than 8 letters has a table of its length too.
+                                   For Each Length As Integer In {6, 9}
+                                       d.lbLength.SelectedItem = Length
+                                       CallPrivate(d.lbLength, "OnClick", EventArgs.Empty)
+                                       d.cmdOK.PerformClick()
+                                   Next
                                End Sub)
         Click(f, 24)
+        Assert.Equal("Sorry - Thear are no phrases that match ??????", Messages(0))
         Assert.Equal("sea breeze", f.lbResults.Items(0))
         f.lbResults.SelectedIndex = 0
         CallPrivate(f.lbResults, "OnDoubleClick", EventArgs.Empty)
