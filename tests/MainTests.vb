@@ -19,11 +19,25 @@ Public Class MainTests
         Assert.Equal(New String() {"Clues", "Results"}, f.TabControl1.TabPages.Cast(Of TabPage).Select(Function(t) t.Text).ToArray())
         Assert.Equal(Color.FromArgb(-65536), f.curGrid.FillColour.Color)
         Assert.Equal(1, Module1.NextGrid)
+        ' The user clicks the grid area and presses an arrow key before any grid exists: the
+        ' click's messages go to the grid control, the key to the control that has the focus then.
+        For Each Button As Integer In {&H201, &H202}
+            CallPrivate(f.curGrid, "WndProc", Message.Create(f.curGrid.Handle, Button, New IntPtr(1), New IntPtr(5 << 16 Or 5)))
+        Next
+        f.ActiveControl.PreProcessMessage(Message.Create(f.ActiveControl.Handle, &H100, New IntPtr(Keys.Right), IntPtr.Zero))
+        Assert.False(f.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub NewGridOfBarsDrawsAnEmptyGridOfItsSize()
         Dim f As frmMain = Start()
+        ' A smaller, numbered grid is open first, its entry turned down by a second click.
+        AddGrid(1, "small", 1)
+        OnDialog(Of frmLoad)(Sub(d) PickRow(d, 0))
+        Click(f, 2)
+        ClickSquare(f, 1, 0)
+        ClickSquare(f, 1, 0)
+        Assert.Equal(WindowsControlLibrary1.XGrid.Direction.Down, f.curGrid.CurClueDir)
         OnDialog(Of frmGridType)(Sub(d)
                                      d.optBars.Checked = True
                                      d.Button1.PerformClick()
@@ -34,6 +48,10 @@ Public Class MainTests
         Assert.Equal(12 * 32 + 1, f.curGrid.Width)
         Assert.True(f.curGrid.Setting)
         Assert.Equal(WindowsControlLibrary1.XGrid.EndWords.None, f.curGrid.sqGrid(11, 11).EndOf)
+        ' A new grid types across.
+        ClickSquare(f, 11, 8)
+        Type(f, "BAR")
+        Assert.Equal("BAR", String.Concat(Enumerable.Range(8, 3).Select(Function(x) f.curGrid.sqGrid(11, x).Letter)))
     End Sub
 
     <Fact>

@@ -75,6 +75,8 @@ Public Class frmMain
         Else
             andSet(Files, IIf(curGrid.gStyle = GridStyle.Bars, MELVOFENBars, MELVOFENBlock))
         End If
+        ' Until there is a grid, the control takes no click and no key.
+        curGrid.Enabled = HasGrid
         If HasGrid And curGrid.GridIsFull Then andSet(CurSet, IIf(Setting, SetFullSetting, SetFullSolving))
         ' Numbering marks the grid's row, so it is offered once the grid is saved.
         For Each b As ToolStripItem In ToolStrip1.Items
@@ -88,6 +90,11 @@ Public Class frmMain
             Select Case CurOpt
                 Case "B00" : ShowOver(frmSave)
                 Case "B01"
+                    ' Nothing draws the grid while frmGridType sets its size ahead of its squares;
+                    ' a new grid types across.
+                    HasGrid = False
+                    ToFirstSquare()
+                    .CurClueDir = Direction.Across
                     ShowOver(frmGridType)
                     .Setting = True
                     .GridIsFull = False
@@ -180,6 +187,7 @@ Public Class frmMain
         curGrid.Setting = ToSet
         curGrid.NeedSave = False
         NumBlocks = -1
+        ToFirstSquare()
         ShowOver(frmLoad)
         If Not curGrid.NeedSave Then
             curGrid.Setting = WasSetting
@@ -192,6 +200,16 @@ Public Class frmMain
         HasGrid = True
         ShowGrid()
         ListClues()
+    End Sub
+
+    ''' <summary>
+    ''' Before a dialog gives the grid other squares, the cursor stops flashing and goes to the first
+    ''' square, which a grid of any size has.
+    ''' </summary>
+    Private Sub ToFirstSquare()
+        curGrid.Timer1.Enabled = False
+        curGrid.CurX = 0
+        curGrid.CurY = 0
     End Sub
 
     ''' <summary>
