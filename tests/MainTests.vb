@@ -52,6 +52,22 @@ Public Class MainTests
         ClickSquare(f, 11, 8)
         Type(f, "BAR")
         Assert.Equal("BAR", String.Concat(Enumerable.Range(8, 3).Select(Function(x) f.curGrid.sqGrid(11, x).Letter)))
+        ' Shown again after a 9 by 9 blocks grid, the dialog's labels read the size that O.K. makes.
+        OnDialog(Of frmGridType)(Sub(d)
+                                     d.sbAcross.Value = 9
+                                     d.sbDown.Value = 9
+                                     CallPrivate(d.sbAcross, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 9))
+                                     CallPrivate(d.sbDown, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 9))
+                                     d.Button1.PerformClick()
+                                 End Sub)
+        Click(f, 1)
+        Dim Labels As String = Nothing
+        OnDialog(Of frmGridType)(Sub(d)
+                                     Labels = d.lbSqAcross.Text & " by " & d.lbSqDown.Text
+                                     d.Button1.PerformClick()
+                                 End Sub)
+        Click(f, 1)
+        Assert.Equal(f.curGrid.sqAcross & " by " & f.curGrid.sqDown, Labels)
     End Sub
 
     <Fact>

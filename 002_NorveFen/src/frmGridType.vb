@@ -31,6 +31,8 @@ Public Class frmGridType
 
         sbAcross.Value = 15
         sbDown.Value = 15
+        lbSqAcross.Text = sbAcross.Value.ToString
+        lbSqDown.Text = sbDown.Value.ToString
 
         optBlocks.Checked = True            ' Blocks style
         optSymmOn.Checked = True
