@@ -43,6 +43,10 @@ Namespace DAO
         Public Function CreateQueryDef(ByVal Name As String, ByVal SQLText As String) As QueryDef
             Return New QueryDef(Me, SQLText)
         End Function
+
+        Public Sub Close()
+            Connection.Close()
+        End Sub
     End Class
 
     Public Class Parameter
@@ -232,6 +236,11 @@ Namespace DAO
 
         Public Sub Delete()
             Query.Command("DELETE FROM " & Table & " WHERE rowid=?", New Object() {RowId()}).ExecuteNonQuery()
+        End Sub
+
+        ''' <summary>Lets the rows go; the recordset has no current record after.</summary>
+        Public Sub Close()
+            Rows.Clear()
         End Sub
     End Class
 

@@ -133,6 +133,12 @@ Public Class SettingTests
         Assert.Equal("Q"c, f.curGrid.sqGrid(2, 3).Letter)
         CallPrivate(f.curGrid, "OnKeyDown", New KeyEventArgs(Keys.Back))
         Assert.Equal(ChrW(0), f.curGrid.sqGrid(2, 3).Letter)
+        ' A click on the closing grid line leaves the cursor where it was.
+        Dim Line As New MouseEventArgs(MouseButtons.Left, 1, 9 * f.curGrid.SqWidth, 5, 0)
+        CallPrivate(f.curGrid, "OnMouseDown", Line)
+        CallPrivate(f.curGrid, "OnMouseClick", Line)
+        Click(f, 14)
+        Assert.Equal(EndWords.Block, f.curGrid.sqGrid(2, 3).EndOf)
     End Sub
 
     <Fact>
@@ -172,5 +178,53 @@ Public Class SettingTests
         Assert.Equal(EndWords.None, f.curGrid.sqGrid(6, 6).EndOf)
         Click(f, 11)
         Assert.Equal("That function is only available for Block Style Grids", Messages(0))
+        ' A bottom bar on the last row has no mirror row.
+        ClickSquare(f, 8, 3)
+        Click(f, 16)
+        Click(f, 22)
+        Assert.Equal(EndWords.None, f.curGrid.sqGrid(8, 3).EndOf)
+        ' Both bars at (2,1) and a bottom bar at (6,6) make its mirror (6,6) carry both: removing
+        ' the right bar and then the bottom bar leaves (2,1) and its bottom mirror (5,7) bare.
+        ClickSquare(f, 2, 1)
+        Click(f, 17)
+        ClickSquare(f, 6, 6)
+        Click(f, 16)
+        ClickSquare(f, 2, 1)
+        Click(f, 21)
+        Click(f, 22)
+        Assert.Equal(EndWords.None, f.curGrid.sqGrid(2, 1).EndOf)
+        Assert.Equal(EndWords.None, f.curGrid.sqGrid(5, 7).EndOf)
+    End Sub
+
+    <Fact>
+    Public Sub NumberedBarsGridHighlightsTheEntryThroughTheClickedSquare()
+        Dim f As frmMain = NewGrid(True)
+        ' Bars right of (0,3), (2,2) and (4,7), under (2,2) and (7,2), each with its mirror.
+        For Each b As Integer() In {New Integer() {0, 3, 15}, New Integer() {2, 2, 17}, New Integer() {4, 7, 15}, New Integer() {7, 2, 16}}
+            ClickSquare(f, b(0), b(1))
+            Click(f, b(2))
+        Next
+        For y As Integer = 0 To 8
+            ClickSquare(f, y, 0)
+            Type(f, "ABCDEFGHI")
+        Next
+        Save(f, "bars")
+        Click(f, 28)
+        ClickSquare(f, 1, 0)
+        Assert.Equal(9, f.curGrid.CurClueLen)
+        ' The square carrying the ending bar belongs to the entry.
+        ClickSquare(f, 0, 1)
+        Assert.Equal(4, f.curGrid.CurClueLen)
+        ' The entry right of the square with both bars starts after it.
+        ClickSquare(f, 2, 3)
+        Assert.Equal(f.curGrid.sqGrid(2, 3).ClueNum, f.curGrid.CurClue)
+        Assert.Equal(6, f.curGrid.CurClueLen)
+        ' A last-column square after a bar is in no entry across; a last-row square under a bar is
+        ' in none down.
+        ClickSquare(f, 4, 8)
+        Assert.Equal(Direction.Down, f.curGrid.CurClueDir)
+        ClickSquare(f, 8, 2)
+        ClickSquare(f, 8, 2)
+        Assert.Equal(Direction.Across, f.curGrid.CurClueDir)
     End Sub
 End Class

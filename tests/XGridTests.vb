@@ -48,6 +48,12 @@ Public Class XGridTests
         Assert.Equal("A1/2 A3/2 A5/5 A7/5 A8/5 A9/2 A10/2 D1/5 D2/5 D3/5 D4/5 D6/3", String.Join(" ", Got))
         Assert.Equal(" 1 (2)", Rows.Rows(0)("cClue"))
         Assert.True(CBool(Query("SELECT gClues FROM Grid WHERE gXword=7").Rows(0)(0)))
+        ' A skeleton's clue rows are numbered ones too, replaced at each numbering.
+        g.gStyle = XGrid.GridStyle.Skeleton
+        g.NumberGrid()
+        g.NumberGrid()
+        Assert.Equal(12, Query("SELECT * FROM Clues WHERE cXword=7").Rows.Count)
+        Assert.Equal(0, Query("SELECT * FROM AlphaClues").Rows.Count)
     End Sub
 
     <Fact>
@@ -77,6 +83,21 @@ Public Class XGridTests
         g.Symmetry = False
         g.CurY = 1 : g.CurX = 0 : g.FillBlock()
         Assert.Equal(XGrid.EndWords.None, g.sqGrid(3, 4).EndOf)
+        ' A grid larger than the first 15 by 15 is sized by its properties alone.
+        Dim Big As New XGrid With {.sqAcross = 21, .sqDown = 21}
+        Big.CreateControl()
+        Big.Draw()
+        Big.CurY = 20 : Big.CurX = 20 : Big.FillBlock()
+        Assert.Equal(XGrid.EndWords.Block, Big.sqGrid(0, 0).EndOf)
+    End Sub
+
+    <Fact>
+    Public Sub KeyAfterAClickOutsideTheSquaresLeavesTheGridAsItWas()
+        Dim g As XGrid = NewGrid(XGrid.GridStyle.Blocks)
+        Ui.CallPrivate(g, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5 * g.SqWidth, 5, 0))
+        Assert.Equal(-1, g.CurX)
+        Ui.CallPrivate(g, "ProcessCmdKey", New Message(), Keys.A)
+        Assert.False(g.Timer1.Enabled)
     End Sub
 
     <Fact>

@@ -31,7 +31,7 @@ Public Class XGrid
     ''' <summary>
     ''' One grid square. sRect is its pixel box from Draw, and Filled is set by a block or by any
     ''' bar. Letter is the set-up letter and Answer the solver's. ClueNum is 0 when unnumbered and
-    ''' 99 while NumberGrid marks entry starts. BlockShown and NumShown are used by Skeleton grids.
+    ''' -1 while NumberGrid marks entry starts. BlockShown and NumShown are used by Skeleton grids.
     ''' </summary>
     Public Structure Sq
         Dim sRect As Rectangle
@@ -62,8 +62,9 @@ Public Class XGrid
         Set(ByVal value As Integer)
             ' Squares are 32 pixels when the count is 20 or less and 24 beyond that. sqDown sets
             ' the same pair, so whichever setter runs last decides: sqAcross 15 and then sqDown 21
-            ' gives 24.
+            ' gives 24. sqGrid is made anew, empty, for the new size.
             newSqAcross = value
+            ReDim sqGrid(newSqDown, newSqAcross)
             If newSqAcross <= 20 Then
                 SqHeight = 32
                 SqWidth = 32
@@ -80,6 +81,7 @@ Public Class XGrid
     Public Property sqDown() As Integer
         Set(ByVal value As Integer)
             newSqDown = value
+            ReDim sqGrid(newSqDown, newSqAcross)
             If newSqDown <= 20 Then
                 SqHeight = 32
                 SqWidth = 32
@@ -356,7 +358,7 @@ Public Class XGrid
         ' sqGrid gets upper bounds sqDown and sqAcross, so each dimension has one spare index
         ' beyond the drawn grid (16 by 16 for the 15 by 15 default). Lookups of the next square at
         ' the last column or row, and the inclusive loops in AnyAnswers, land on that spare cell.
-        ' Setting sqDown or sqAcross later does not resize this array.
+        ' Setting sqDown or sqAcross later makes the array anew in the same way.
         ReDim sqGrid(sqDown, sqAcross)
     End Sub
 
@@ -417,6 +419,8 @@ Public Class XGrid
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Dim retval As Boolean = False
 
+        ' A click outside the squares leaves no cursor square, and the key gets normal handling.
+        If CurX < 0 Then Return False
         ' Before the cursor moves, the old square loses its highlight and gets its content back.
         ' Flashing then restarts at the new square.
         DelHiLight()
@@ -592,6 +596,10 @@ Public Class XGrid
             sqGrid(mySym.Y, mySym.X).EndOf = EndWords.None
         End If
         g.Dispose()
+        If Setting Then
+            GridIsFull = False
+            GridIsFull = Me.IsFull
+        End If
         Me.NeedSave = True
         Me.Invalidate()
 
@@ -642,6 +650,7 @@ Public Class XGrid
         End With
         g.FillRectangle(Me.BackGroundColour, sRect)
         sqGrid(MyY, MyX).EndOf = EndWords.None
+        g.Dispose()
 
     End Sub
     Public Sub AddBar(ByVal b As EndWords)
@@ -776,6 +785,7 @@ Public Class XGrid
     Public Sub DelBar(ByVal b As EndWords)
         Dim g As Graphics
         Dim mySym As Point
+        Dim myCur As New Point(CurX, CurY)
         Dim sRect As Rectangle
 
         g = Graphics.FromHwnd(Me.Handle)
@@ -833,10 +843,12 @@ Public Class XGrid
                             Case EndWords.BarBoth
                                 sqGrid(mySym.Y, mySym.X).EndOf = EndWords.BarHoriz
                                 ' AddBar draws at the cursor, so the cursor is moved to the mirror
-                                ' square and is left there.
+                                ' square and back.
                                 CurX = mySym.X
                                 CurY = mySym.Y
                                 AddBar(EndWords.BarHoriz)
+                                CurX = myCur.X
+                                CurY = myCur.Y
                                 sqGrid(mySym.Y, mySym.X).Filled = False
                         End Select
                         If mySym.Y > 0 AndAlso sqGrid(mySym.Y - 1, mySym.X).EndOf = EndWords.BarDot Then
@@ -871,7 +883,7 @@ Public Class XGrid
                         End If
                     End If
                     mySym = Me.getSymmetry(EndWords.BarHoriz)
-                    If Not mySym.X = -1 Then
+                    If (Not mySym.X = -1) And (Not mySym.Y = -1) Then
                         sRect = sqGrid(mySym.Y, mySym.X).sRect
                         With sRect
                             .X = .X + 1
@@ -894,6 +906,8 @@ Public Class XGrid
                                 CurX = mySym.X
                                 CurY = mySym.Y
                                 AddBar(EndWords.BarVert)
+                                CurX = myCur.X
+                                CurY = myCur.Y
                         End Select
                         If mySym.X > 0 AndAlso sqGrid(mySym.Y, mySym.X - 1).EndOf = EndWords.BarDot Then
                             Me.DelDot(mySym.Y, mySym.X - 1)
@@ -971,7 +985,7 @@ Public Class XGrid
         Else
             Me.sqGrid(CurY, CurX).Answer = l
         End If
-        ' Only this method and FillBlock recompute GridIsFull in this class.
+        ' This method and FillBlock recompute GridIsFull, as DelLetter and DelBlock do while setting.
         GridIsFull = Me.IsFull
         Me.NeedSave = True
 
@@ -994,6 +1008,7 @@ Public Class XGrid
         ' below then wipes the letter that HideX redrew.
         Me.HideX()
         g.FillRectangle(Me.BackGroundColour, sRect)
+        g.Dispose()
         ' The fill also erased the clue number, so it is drawn again. Str adds a leading space,
         ' which AddNumber trims.
         If sqGrid(Me.CurY, Me.CurX).ClueNum > 0 Then
@@ -1001,6 +1016,8 @@ Public Class XGrid
         End If
         If Setting Then
             Me.sqGrid(CurY, CurX).Letter = Nothing
+            GridIsFull = False
+            GridIsFull = Me.IsFull
         Else
             Me.sqGrid(CurY, CurX).Answer = Nothing
         End If
@@ -1080,6 +1097,7 @@ Public Class XGrid
         Next v
         Me.Name = "New Grid"
         Me.Title = "This is where the title goes"
+        Me.GridIsFull = False
         Me.NeedSave = False
 
     End Sub
@@ -1207,15 +1225,17 @@ Public Class XGrid
         ClueNum = 0
         If gStyle = GridStyle.Bars Then
             If Me.CurX > 0 Then
-                Do
-                    Me.CurX = Me.CurX - 1
-                Loop Until ((Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarVert) Or _
-                (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarVert) Or _
+                Do Until ((Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarVert) Or _
+                (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarBoth) Or _
                 Me.CurX = 0)
-                If (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarVert) Or _
-                (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarBoth) Then
-                    Me.CurX = Me.CurX + 1
-                End If
+                    Me.CurX = Me.CurX - 1
+                Loop
+            End If
+            ' A start at column 0 backs up to -1, and this puts the cursor back inside the grid.
+            If Me.CurX < 0 Then Me.CurX = 0
+            If (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarVert) Or _
+            (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarBoth) Then
+                Me.CurX = Me.CurX + 1
             End If
             If gStyle = GridStyle.BlocksAlpha Then
                 ClueNum = 99
@@ -1316,7 +1336,7 @@ Public Class XGrid
             If Me.CurClueDir = XGrid.Direction.Across Then
                 If Me.gStyle = GridStyle.Bars Then
                     ' The loop stops on the square carrying the ending bar, and the block that
-                    ' follows highlights that square.
+                    ' follows highlights and counts that square.
                     Do While (Not (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarVert)) And _
                              (Not (Me.sqGrid(Me.CurY, Me.CurX).EndOf = EndWords.BarBoth)) And _
                         (Me.CurX < Me.sqAcross)
@@ -1332,7 +1352,8 @@ Public Class XGrid
                         CurX = CurX + 1
 
                     Loop
-                    If (Me.CurX < Me.sqAcross - 1) Then
+                    If (Me.CurX < Me.sqAcross) Then
+                        ii = ii + 1
                         Me.FillHiLight()
                         ppt.X = Me.CurX
                         ppt.Y = Me.CurY
@@ -1374,7 +1395,8 @@ Public Class XGrid
                         Me.RePaint()
                         CurY = CurY + 1
                     Loop
-                    If Me.CurY < Me.sqDown - 1 Then
+                    If Me.CurY < Me.sqDown Then
+                        ii = ii + 1
                         Me.FillHiLight()
                         ppt.X = Me.CurX
                         ppt.Y = Me.CurY
@@ -1442,7 +1464,8 @@ Public Class XGrid
                         CurX = CurX + 1
 
                     Loop
-                    If (Me.CurX < Me.sqAcross - 1) Then
+                    If (Me.CurX < Me.sqAcross) Then
+                        ii = ii + 1
                         Me.FillHiLight()
                         ppt.X = Me.CurX
                         ppt.Y = Me.CurY
@@ -1482,7 +1505,8 @@ Public Class XGrid
                         Me.RePaint()
                         CurY = CurY + 1
                     Loop
-                    If Me.CurY < Me.sqDown - 1 Then
+                    If Me.CurY < Me.sqDown Then
+                        ii = ii + 1
                         Me.FillHiLight()
                         ppt.X = Me.CurX
                         ppt.Y = Me.CurY
@@ -1617,7 +1641,7 @@ Public Class XGrid
             While ii >= 1
                 If Me.sqGrid(ii, i).EndOf = XGrid.EndWords.Block Then
                     Me.CurY = ii + 1
-                    Return Me.sqGrid(ii, i).Letter
+                    Return Me.sqGrid(Me.CurY, Me.CurX).Letter
                 End If
                 ii -= 1
             End While
@@ -1764,8 +1788,8 @@ Public Class XGrid
                         Return True
                     End If
                 Case Me.sqAcross - 1
-                    If (Me.sqGrid(CurY, CurX - 2).EndOf <> EndWords.BarVert) And _
-                       (Me.sqGrid(CurY, CurX - 2).EndOf <> EndWords.BarBoth) Then
+                    If (Me.sqGrid(CurY, CurX - 1).EndOf <> EndWords.BarVert) And _
+                       (Me.sqGrid(CurY, CurX - 1).EndOf <> EndWords.BarBoth) Then
                         Return True
 
                     End If
@@ -1818,8 +1842,8 @@ Public Class XGrid
                         Return True
                     End If
                 Case Me.sqDown - 1
-                    If (Me.sqGrid(CurY - 2, CurX).EndOf <> EndWords.BarHoriz) And _
-                       (Me.sqGrid(CurY - 2, CurX).EndOf <> EndWords.BarBoth) Then
+                    If (Me.sqGrid(CurY - 1, CurX).EndOf <> EndWords.BarHoriz) And _
+                       (Me.sqGrid(CurY - 1, CurX).EndOf <> EndWords.BarBoth) Then
                         Return True
 
                     End If
@@ -1854,8 +1878,8 @@ Public Class XGrid
         'just check for letters and blocks
         CountFull = 0
 
-        ' Once GridIsFull is True no recount is made, so deleting letters or blocks never sets it
-        ' back to False through this function.
+        ' Once GridIsFull is True no recount is made, so DelLetter and DelBlock set it back to
+        ' False while setting before they count again, and ClearGrid sets it to False.
         If GridIsFull Then Return True
         For ii = 0 To sqDown - 1
             For i = 0 To sqAcross - 1
@@ -1882,7 +1906,7 @@ Public Class XGrid
     End Function
 
     ''' <summary>
-    ''' Numbers the grid in two passes. First every entry start is marked with the placeholder 99.
+    ''' Numbers the grid in two passes. First every entry start is marked with the placeholder -1.
     ''' Then a row-by-row scan replaces the placeholders with 1, 2, 3 and so on, so the numbers
     ''' follow reading order in both directions. GridIsFull must be True. The clue list is then
     ''' written through GenerateClues.
@@ -1919,7 +1943,7 @@ Public Class XGrid
                         If (Me.sqGrid(ii, i).EndOf = EndWords.None) And _
                        (Me.sqGrid(ii, i + 1).EndOf = EndWords.None) Then
                             NumAcross = True
-                            Me.sqGrid(ii, i).ClueNum = 99
+                            Me.sqGrid(ii, i).ClueNum = -1
                         End If
                     Else
                         If Me.sqGrid(ii, i).EndOf = EndWords.Block Then
@@ -1936,7 +1960,7 @@ Public Class XGrid
                         If (Me.sqGrid(ii, i).EndOf = EndWords.None) And _
                        (Me.sqGrid(ii + 1, i).EndOf = EndWords.None) Then
                             NumDown = True
-                            Me.sqGrid(ii, i).ClueNum = 99
+                            Me.sqGrid(ii, i).ClueNum = -1
                         End If
                     Else
                         If Me.sqGrid(ii, i).EndOf = EndWords.Block Then
@@ -1956,7 +1980,7 @@ Public Class XGrid
                         If (Me.sqGrid(ii, i).EndOf = EndWords.None Or sqGrid(ii, i).EndOf = EndWords.BarHoriz) And _
                         (Me.sqGrid(ii, i + 1).EndOf = EndWords.None Or sqGrid(ii, i + 1).EndOf = EndWords.BarHoriz) Then
                             NumAcross = True
-                            Me.sqGrid(ii, i).ClueNum = 99
+                            Me.sqGrid(ii, i).ClueNum = -1
                         End If
                     Else
                         If (Me.sqGrid(ii, i).EndOf = EndWords.BarVert Or Me.sqGrid(ii, i).EndOf = EndWords.BarBoth) Then
@@ -1975,7 +1999,7 @@ Public Class XGrid
                         If (Me.sqGrid(ii, i).EndOf = EndWords.None Or sqGrid(ii, i).EndOf = EndWords.BarVert) And _
                         (Me.sqGrid(ii + 1, i).EndOf = EndWords.None Or sqGrid(ii + 1, i).EndOf = EndWords.BarVert) Then
                             NumDown = True
-                            Me.sqGrid(ii, i).ClueNum = 99
+                            Me.sqGrid(ii, i).ClueNum = -1
                         End If
                     Else
                         If (Me.sqGrid(ii, i).EndOf = EndWords.BarBoth Or Me.sqGrid(ii, i).EndOf = EndWords.BarHoriz) Then
@@ -1990,7 +2014,7 @@ Public Class XGrid
 
         For ii = 0 To sqDown - 1
             For i = 0 To sqAcross - 1
-                If Me.sqGrid(ii, i).ClueNum = 99 Then
+                If Me.sqGrid(ii, i).ClueNum = -1 Then
                     ClueNum = ClueNum + 1
                     Me.sqGrid(ii, i).ClueNum = ClueNum
                     Me.CurX = i
@@ -2006,7 +2030,7 @@ Public Class XGrid
     ''' <summary>
     ''' Replaces the stored clue rows for GridNum with one row per entry, giving its number or start
     ''' letter, its direction and its length. It then marks the grid's Grid row as having clues. cDB
-    ''' is opened on every call.
+    ''' is opened on every call and closed at its end.
     ''' </summary>
     Private Sub GenerateClues()
         Dim LoopAcross As Integer
@@ -2045,7 +2069,7 @@ Public Class XGrid
 
         DoClue = 0 'counts through the clue length to find out length of clue
         If Not (Me.gStyle = GridStyle.Bars) Then
-            If Me.gStyle = GridStyle.Blocks Then
+            If Me.gStyle <> GridStyle.BlocksAlpha Then
                 WasAcross = XGrid.Direction.Across
                 'Find all the clues across
                 For LoopDown = 0 To Me.sqDown - 1
@@ -2112,8 +2136,8 @@ Public Class XGrid
             Else 'exo aaand blocks Alpha
                 'find all the clues across
                 WasAcross = XGrid.Direction.Across
-                ' The other block styles key each entry by the Letter in its start square and
-                ' write it through the String overload of MakeClue.
+                ' Alphabetic blocks key each entry by the Letter in its start square and write
+                ' it through the String overload of MakeClue.
                 StLetter = ""
                 For LoopDown = 0 To Me.sqDown - 1
                     For LoopAcross = 0 To Me.sqAcross - 1
@@ -2240,10 +2264,10 @@ Public Class XGrid
 
         'now we have some blocks at the end of the puzzle - renumber them
         For LoopDown = 0 To Me.sqDown - 1
-            ' NumberGrid replaces its 99 placeholders before calling, so this pass only changes
-            ' squares that still hold 99. Numbering continues from the current value of DoClue.
+            ' NumberGrid replaces its -1 placeholders before calling, so this pass only changes
+            ' squares that still hold -1. Numbering continues from the current value of DoClue.
             For LoopAcross = 0 To Me.sqAcross - 1
-                If Me.sqGrid(LoopDown, LoopAcross).ClueNum = 99 Then
+                If Me.sqGrid(LoopDown, LoopAcross).ClueNum = -1 Then
                     DoClue = DoClue + 1
                     Me.sqGrid(LoopDown, LoopAcross).ClueNum = DoClue
                     Me.CurX = LoopAcross
@@ -2260,6 +2284,8 @@ Public Class XGrid
             .Fields("gclues").Value = True
             .Update()
         End With
+        MySet.Close()
+        cDB.Close()
     End Sub
     Private Sub MakeClue(ByVal c As Integer, ByVal d As Direction, ByVal l As Integer)
         'This adds a clue to the clue table.

@@ -11,6 +11,8 @@ Public Class frmMain
     Private ClueRows As New List(Of Object())
     ''' <summary>The square last clicked, so that a second click turns the entry's direction.</summary>
     Private LastX As Integer = -1, LastY As Integer = -1
+    ''' <summary>The cursor square before a click, which a click outside the squares keeps.</summary>
+    Private Before As Point
 
     ''' <summary>
     ''' The toolbar: the index of each icon that has a job, and its tooltip. Each button is named
@@ -217,9 +219,17 @@ Public Class frmMain
     ''' entry through the square is highlighted, across or down; a second click on a square in
     ''' both turns the direction.
     ''' </summary>
+    Private Sub curGrid_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles curGrid.MouseDown
+        Before = New Point(curGrid.CurX, curGrid.CurY)
+    End Sub
+
     Private Sub curGrid_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles curGrid.MouseClick
         With curGrid
-            If .CurX < 0 Then Exit Sub
+            If .CurX < 0 Then
+                .CurX = Before.X
+                .CurY = Before.Y
+                Exit Sub
+            End If
             .Focus()
             If .Clues Then
                 Dim x As Integer = .CurX, y As Integer = .CurY
