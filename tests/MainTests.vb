@@ -74,7 +74,11 @@ Public Class MainTests
     Public Sub OpenListsTheGridsFindsOneByNameAndDrawsThePickedOne()
         Dim f As frmMain = Start()
         AddGrid(1, "alpha")
-        AddGrid(2, "beta")
+        ' A grid without a name, before the one searched for.
+        Query("INSERT INTO Grid (gXword, gX, gY, gType, gTitle) VALUES (2, 5, 5, 0, 'T2')")
+        AddGrid(3, "beta")
+        ' A picked grid without a preamble drops the one of the grid open before.
+        f.curGrid.Preamble = "Read this first"
         Dim Listed As Integer
         OnDialog(Of frmLoad)(Sub(d)
                                  Listed = d.GridDataGridView.Rows.Count
@@ -87,9 +91,10 @@ Public Class MainTests
                                  PickRow(d, d.GridDataGridView.SelectedRows(0).Index)
                              End Sub)
         Click(f, 2)
-        Assert.Equal(2, Listed)
+        Assert.Equal(3, Listed)
         Assert.Equal(New String() {"gamma not found - sorry"}, Messages.ToArray())
-        Assert.Equal(2, f.curGrid.GridNum)
+        Assert.Equal(3, f.curGrid.GridNum)
+        Assert.Equal("", f.curGrid.Preamble & "")
         Assert.Equal("Q"c, f.curGrid.sqGrid(0, 0).Letter)
         Assert.Equal(WindowsControlLibrary1.XGrid.EndWords.Block, f.curGrid.sqGrid(0, 1).EndOf)
         Assert.True(f.ToolStrip1.Items("B01").Enabled)
@@ -129,6 +134,9 @@ Public Class MainTests
                                        d.txtWord.Text = "ice cream"
                                        d.cmdAdd.PerformClick()
                                        d.cmdFind.PerformClick()
+                                       d.txtWord.Text = "Ice cream!"
+                                       d.cmdFind.PerformClick()
+                                       Found &= ", " & d.lbFoundOK.Text
                                        d.txtWord.Text = "ab"
                                        d.cmdFind.PerformClick()
                                        d.txtWord.Text = "crane"
@@ -136,7 +144,7 @@ Public Class MainTests
                                        d.cmdExit.PerformClick()
                                    End Sub)
         Click(f, 6)
-        Assert.Equal("The word crane was found OK", Found)
+        Assert.Equal("The word crane was found OK, The phrase Ice cream! was found OK", Found)
         Assert.Equal(New String() {"crane was not found in the dictionary", "crane is already in the dictionary",
                                    "Minimum length of word is 3 letters", "This will delete crane - Are you sure ?"}, Messages.ToArray())
         Assert.Equal(0, Query("SELECT * FROM [5]", "Words").Rows.Count)
@@ -154,6 +162,24 @@ Public Class MainTests
                                 End Sub)
         Click(f, 9)
         Assert.Equal(Color.Black.ToArgb(), CInt(Query("SELECT LineColour FROM Control").Rows(0)(0)))
+        ' A colour picked for one swatch does not go to another whose dialog is cancelled; an
+        ' italic font is refused and not stored.
+        Dim Block As Color
+        OnDialog(Of frmOptions)(Sub(d)
+                                    Choose(DialogResult.OK, Sub() d.cd.Color = Color.Blue)
+                                    d.cmdLine.PerformClick()
+                                    Block = d.pbBlock.BackColor
+                                    Choose(DialogResult.Cancel)
+                                    d.cmdBlock.PerformClick()
+                                    Assert.Equal(Block, d.pbBlock.BackColor)
+                                    Choose(DialogResult.OK, Sub() d.fd.Font = New Font("DejaVu Sans", 20, FontStyle.Italic))
+                                    d.cmdFont.PerformClick()
+                                    d.cmdExit.PerformClick()
+                                End Sub)
+        Click(f, 9)
+        Assert.Equal("Only Regular and Bold styles are allowed", Messages(0))
+        Assert.Equal(Color.Blue.ToArgb(), CInt(Query("SELECT LineColour FROM Control").Rows(0)(0)))
+        Assert.DoesNotContain("20", CStr(Query("SELECT FontString FROM Control").Rows(0)(0)))
         OnDialog(Of frmOptions)(Sub(d)
                                     d.pbLine.BackColor = Color.Blue
                                     d.pbBlock.BackColor = Color.Green

@@ -21,6 +21,7 @@ Public Class RulesTests
     <Fact>
     Public Sub PunctuationAndPhrasesAreTold()
         Assert.Equal("sat nav", StripPunc("s.a.t. nav!"))
+        Assert.Equal("SAT nav", StripPunc("S.A.T. nav!"))
         Assert.True(IsPhrase("ice cream"))
         Assert.False(IsPhrase("icecream"))
     End Sub

@@ -113,20 +113,37 @@ Public Class SolvingTests
         CreatePhrase(p, z)
         Query("INSERT INTO [9] (phrase, spval, sorted) VALUES ('" & p & "', " & z & ", '')", "Phrases")
         ClickSquare(f, 1, 0)
+        Dim Offered As Object = Nothing
         OnDialog(Of frmSearch)(Sub(d)
+                                   ' Phrases are offered from 8 letters; OK before a length is
+                                   ' chosen says so, and one chosen with the arrow keys counts.
                                    d.optPhrases.Checked = True
-                                   ' A phrase shorter than 8 letters has a table of its length too.
-                                   For Each Length As Integer In {6, 9}
+                                   Offered = d.lbLength.Items(0)
+                                   d.cmdOK.PerformClick()
+                                   Assert.False(d.IsDisposed)
+                                   d.lbLength.SelectedItem = 9
+                                   d.cmdOK.PerformClick()
+                                   Assert.True(d.IsDisposed)
+                               End Sub)
+        Click(f, 24)
+        Assert.Equal(8, Offered)
+        Assert.Equal("Please select a length that fits the grid", Messages(0))
+        Assert.Equal("sea breeze", f.lbResults.Items(0))
+        f.lbResults.SelectedIndex = 0
+        CallPrivate(f.lbResults, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal("SEABREEZE", String.Concat(Enumerable.Range(0, 9).Select(Function(x) f.curGrid.sqGrid(1, x).Answer)))
+
+        ' A length that runs past the grid's edge from the entry's start is not searched.
+        ClickSquare(f, 0, 6)
+        OnDialog(Of frmSearch)(Sub(d)
+                                   For Each Length As Integer In {9, 4}
                                        d.lbLength.SelectedItem = Length
                                        CallPrivate(d.lbLength, "OnClick", EventArgs.Empty)
                                        d.cmdOK.PerformClick()
                                    Next
                                End Sub)
         Click(f, 24)
-        Assert.Equal("Sorry - Thear are no phrases that match ??????", Messages(0))
-        Assert.Equal("sea breeze", f.lbResults.Items(0))
-        f.lbResults.SelectedIndex = 0
-        CallPrivate(f.lbResults, "OnDoubleClick", EventArgs.Empty)
-        Assert.Equal("SEABREEZE", String.Concat(Enumerable.Range(0, 9).Select(Function(x) f.curGrid.sqGrid(1, x).Answer)))
+        Assert.Equal("Please select a length that fits the grid", Messages(1))
+        Assert.Equal(3, f.lbResults.Items.Count)
     End Sub
 End Class

@@ -11,6 +11,7 @@ Public Module Ui
     Public Messages As New List(Of String)
     Private Answers As New Queue(Of DialogResult)
     Private Inputs As New Queue(Of String)
+    Private Choices As New Queue(Of Action)
     ''' <summary>
     ''' Two timers, since Mono fires no timer again while its Tick runs and acts often open message
     ''' boxes. Start makes both anew on the test's own thread, whose message loop runs them.
@@ -24,6 +25,7 @@ Public Module Ui
         NewFolder()
         Messages.Clear()
         Answers.Clear()
+        Choices.Clear()
         Acts.Clear()
         Failure = Nothing
         Dim f As frmMain = Restart()
@@ -53,6 +55,12 @@ Public Module Ui
         Answers.Enqueue(r)
     End Sub
 
+    ''' <summary>Makes the user's choice, if any, in the next colour or font dialog and answers it with r.</summary>
+    Public Sub Choose(ByVal r As DialogResult, Optional ByVal Choice As Action = Nothing)
+        Choices.Enqueue(Choice)
+        Answers.Enqueue(r)
+    End Sub
+
     ''' <summary>Types s into the next input box (InputBox) and presses OK.</summary>
     Public Sub Input(ByVal s As String)
         Inputs.Enqueue(s)
@@ -77,6 +85,12 @@ Public Module Ui
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
                 f.Close()
+                Exit Sub
+            End If
+            If Not f.IsDisposed AndAlso f.Visible AndAlso f.GetType().Name = "DialogForm" AndAlso Choices.Count > 0 Then
+                Dim Choice As Action = Choices.Dequeue()
+                If Choice IsNot Nothing Then Choice()
+                f.DialogResult = Answers.Dequeue()
                 Exit Sub
             End If
             If Not f.IsDisposed AndAlso f.Visible AndAlso f.GetType() Is GetType(Form) AndAlso f.AcceptButton IsNot Nothing AndAlso Inputs.Count > 0 Then

@@ -289,8 +289,8 @@ Module Module1
         For i = 1 To Len(s)
             temp = Mid(s, i, 1)
 
-            ' Anything outside a to z, other than a space, is dropped.
-            If (temp >= "a" And temp <= "z") Or temp = " " Then
+            ' Anything outside a to z and A to Z, other than a space, is dropped.
+            If (temp >= "a" And temp <= "z") Or (temp >= "A" And temp <= "Z") Or temp = " " Then
                 Out = Out & temp
             End If
         Next i

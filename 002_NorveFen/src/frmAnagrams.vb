@@ -49,12 +49,13 @@ Public Class frmAnagrams
 		If optWord.Checked = True Then
 			' Each word length has its own table, named by the letter count; rows match on the
 			' sorted-letters key. Quotes are doubled for the SQL literal.
-			TheQry = "SELECT word from " & CStr(maxlen) & " WHERE sorted='" & Replace(sorted, "'", "''") & "'"
+			TheQry = "SELECT word from [" & CStr(maxlen) & "] WHERE sorted='" & Replace(sorted, "'", "''") & "'"
 			MySet = wDB.OpenRecordset(TheQry)
 
 			' Leave before MoveFirst, which raises an error in DAO on an empty recordset.
 			If MySet.RecordCount = 0 Then
 				MessageBox.Show("Sorry no matches found")
+				MySet.Close()
 				Exit Sub
 			End If
 			' New matches are appended; the list is cleared only when the form loads.
@@ -64,6 +65,7 @@ Public Class frmAnagrams
 					lbResults.Items.Add(.Fields("word").Value)
 					.MoveNext()
 				Loop
+				.Close()
 			End With
 		End If
 	End Sub

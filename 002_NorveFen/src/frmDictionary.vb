@@ -51,9 +51,9 @@ Public Class frmDictionary
             lbFoundOK.Text = "The word " & Old & " was found OK"
             lbFoundOK.Visible = True
         Else
-            ' Phrases are stored without spaces, so the table is chosen by letter count: "ice
-            ' cream" becomes "icecream", table 8.
-            Phrase = StripSpaces(txtWord.Text)
+            ' Phrases are stored as Add stores them, in lower case without punctuation or spaces,
+            ' so the table is chosen by letter count: "Ice cream!" becomes "icecream", table 8.
+            Phrase = StripSpaces(StripPunc(LCase(txtWord.Text)))
             Sql = "select phrase from " & Len(Phrase) _
               & " where phrase=[pValue]"
             MySet = OpenQuery(pDB, Sql, Phrase)

@@ -128,13 +128,14 @@ Public Class frmGridType
     ''' stops at 27 (Maximum 28, LargeChange 2).
     ''' </summary>
     Private Sub sbAcross_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbAcross.Scroll
-        frmMain.curGrid.sqAcross = sbAcross.Value
-        lbSqAcross.Text = sbAcross.Value.ToString
+        ' Value takes the new position only after Scroll, so NewValue is read.
+        frmMain.curGrid.sqAcross = e.NewValue
+        lbSqAcross.Text = e.NewValue.ToString
     End Sub
 
     Private Sub sbDown_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles sbDown.Scroll
-        frmMain.curGrid.sqDown = sbDown.Value
-        lbSqDown.Text = sbDown.Value
+        frmMain.curGrid.sqDown = e.NewValue
+        lbSqDown.Text = e.NewValue
     End Sub
 
     ''' <summary>

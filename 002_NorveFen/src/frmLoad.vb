@@ -88,6 +88,8 @@ Public Class frmLoad
 
             If Not IsDBNull(GridDataGridView.Rows(i).Cells("gPreamble").Value) Then
                 .Preamble = GridDataGridView.Rows(i).Cells("gPreamble").Value
+            Else
+                .Preamble = Nothing
             End If
             .Score = GridDataGridView.Rows(i).Cells("gScore").Value
             .sqAcross = GridDataGridView.Rows(i).Cells("gX").Value
@@ -173,7 +175,7 @@ Public Class frmLoad
         For i = 0 To GridDataGridView.Rows.Count - 1
             ' Only an exact text match counts. Each row that does not match moves the navigator on
             ' one record.
-            If GridDataGridView.Rows(i).Cells("gName").Value = txtName.Text Then
+            If GridDataGridView.Rows(i).Cells("gName").Value & "" = txtName.Text Then
                 GridDataGridView.Rows(i).Selected = True
 
                 Exit Sub
@@ -228,6 +230,8 @@ Public Class frmLoad
                 Loop
             End With
         End If
+        rsClues.Close()
+        rsNewClues.Close()
     End Sub
 
     Public Sub CopyLetters()
@@ -269,6 +273,8 @@ Public Class frmLoad
                 Loop
             End With
         End If
+        rsLetters.Close()
+        rsNewLetters.Close()
     End Sub
 
     Public Sub CopyLettersNP()
@@ -350,6 +356,8 @@ Public Class frmLoad
                 Loop
             End With
         End If
+        rsLetters.Close()
+        rsNewLetters.Close()
 
 
     End Sub
@@ -377,6 +385,7 @@ Public Class frmLoad
             .Fields("gAlpha").Value = False
             .Fields("gIsFull").Value = True
             .Update()
+            .Close()
         End With
         ' Grids up to 20 squares across use 32-pixel squares, and wider ones use 24. For example,
         ' 15 across gives 32 and 21 across gives 24.
@@ -418,6 +427,7 @@ Public Class frmLoad
             .Fields("gAlpha").Value = False
             .Fields("gIsFull").Value = True
             .Update()
+            .Close()
         End With
         If frmMain.curGrid.sqAcross <= 20 Then
             frmMain.curGrid.SqHeight = 32

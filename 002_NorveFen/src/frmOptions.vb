@@ -1,39 +1,39 @@
 Public Class frmOptions
     Private Sub cmdBackGround_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBackGround.Click
 
-        cd.ShowDialog()
-
-        pbBackground.BackColor = cd.Color
+        If cd.ShowDialog() = DialogResult.OK Then
+            pbBackground.BackColor = cd.Color
+        End If
     End Sub
 
     Private Sub cmdBlock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBlock.Click
 
-        cd.ShowDialog()
-
-        pbBlock.BackColor = cd.Color
+        If cd.ShowDialog() = DialogResult.OK Then
+            pbBlock.BackColor = cd.Color
+        End If
     End Sub
 
 
     Private Sub cmdLine_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLine.Click
 
-        cd.ShowDialog()
-
-        pbLine.BackColor = cd.Color
+        If cd.ShowDialog() = DialogResult.OK Then
+            pbLine.BackColor = cd.Color
+        End If
     End Sub
 
 
     Private Sub cmdText_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdText.Click
 
-        cd.ShowDialog()
-
-        pbText.BackColor = cd.Color
+        If cd.ShowDialog() = DialogResult.OK Then
+            pbText.BackColor = cd.Color
+        End If
     End Sub
 
     Private Sub cmdHighLight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdHighLight.Click
 
-        cd.ShowDialog()
-
-        pbHighLight.BackColor = cd.Color
+        If cd.ShowDialog() = DialogResult.OK Then
+            pbHighLight.BackColor = cd.Color
+        End If
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
@@ -81,6 +81,7 @@ Public Class frmOptions
             frmMain.curGrid.Font = Label1.Font
 
             .Update()
+            .Close()
 
         End With
 
@@ -127,6 +128,8 @@ Public Class frmOptions
         ' Italic (3) included, is rejected.
         If fd.Font.Style > 1 Then
             MessageBox.Show("Only Regular and Bold styles are allowed", "Crossword", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
+            ' The refused font is not kept for Exit to store.
+            fd.Font = Label1.Font
         Else
             Label1.Font = fd.Font
         End If

@@ -61,6 +61,7 @@ Public Class frmSave
             Case 0 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Blocks"
             Case 2 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Alpha"
             Case 3 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Skeleton"
+            Case 4 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Num.Puzzle"
 
         End Select
     End Sub
@@ -159,6 +160,8 @@ Public Class frmSave
                 Loop
             End With
         End If
+        qdCurrent.Close()
+        qdNext.Close()
     End Sub
 
     ''' <summary>

@@ -72,7 +72,7 @@ Public Class frmSearch
                         optDown.Checked = True
                     End If
                     ' Preselects the current clue's length; if no item matches, nothing is
-                    ' selected and l keeps its earlier value.
+                    ' selected and l stays 0 from FillList.
                     For i As Integer = 0 To lbLength.Items.Count - 1
                         If lbLength.Items.Item(i) = .CurClueLen Then
                             lbLength.SelectedIndex = i
@@ -95,6 +95,13 @@ Public Class frmSearch
 
         frmMain.lbResults.Items.Clear()
 
+        ' The pattern is read from the grid, so a length must be chosen that fits from the cursor.
+        If l = 0 Or (SearchDir = XGrid.Direction.Across And frmMain.curGrid.CurX + l > frmMain.curGrid.sqAcross) Or _
+            (SearchDir = XGrid.Direction.Down And frmMain.curGrid.CurY + l > frmMain.curGrid.sqDown) Then
+            MessageBox.Show("Please select a length that fits the grid", "Crossword", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
+            Exit Sub
+        End If
+
         If wp = "W" Then
             SearchText = LCase(MakeSearch(SearchDir, l, wp))
 
@@ -107,6 +114,7 @@ Public Class frmSearch
             ' again.
             If MySet.RecordCount = 0 Then
                 MessageBox.Show("Sorry - Thear are no words that match " & SearchText, "Crossword", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
+                MySet.Close()
                 Exit Sub
             End If
 
@@ -123,6 +131,7 @@ Public Class frmSearch
             MySet = pDB.OpenRecordset(sql)
             If MySet.RecordCount = 0 Then
                 MessageBox.Show("Sorry - Thear are no phrases that match " & SearchText, "Crossword", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly, False)
+                MySet.Close()
                 Exit Sub
             End If
 
@@ -136,6 +145,7 @@ Public Class frmSearch
                 MySet.MoveNext()
             Loop
         End If
+        MySet.Close()
 
         frmMain.TabControl1.SelectTab("Results")
         ' Processes pending messages, including the tab switch, before the form is disposed.
@@ -159,7 +169,7 @@ Public Class frmSearch
         End If
     End Sub
 
-    Private Sub lbLength_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbLength.Click
+    Private Sub lbLength_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbLength.Click, lbLength.SelectedIndexChanged
         l = CInt(Val(lbLength.SelectedItem))
     End Sub
 
@@ -168,6 +178,7 @@ Public Class frmSearch
         Dim minL As Integer
 
         lbLength.Items.Clear()
+        l = 0
         ' Words start at 3 letters and phrases at 8. The top is sqAcross in both directions, so if
         ' sqAcross is below the minimum the list is empty.
         If wp = "W" Then
@@ -195,6 +206,8 @@ Public Class frmSearch
         Else
             wp = "P"
         End If
+        ' Words and phrases have lengths of their own.
+        FillList()
     End Sub
 
     Private Sub optPhrases_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optPhrases.CheckedChanged
