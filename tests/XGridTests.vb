@@ -7,14 +7,22 @@ Public Class XGridTests
         g.gStyle = Style
         g.sqAcross = 5
         g.sqDown = 5
-        ReDim g.sqGrid(g.sqDown, g.sqAcross)
         g.SetSize()
         g.CreateControl()
         g.Draw()
         Return g
     End Function
 
-    Private Shared Sub Fill(ByVal g As XGrid)
+    ''' <summary>
+    ''' A grid of the style stored as grid Num, with a block at (0,2) and its mirror (4,2), and a
+    ''' letter in every other square.
+    ''' </summary>
+    Private Shared Function FullGrid(ByVal Num As Integer, ByVal Style As XGrid.GridStyle) As XGrid
+        NewFolder()
+        Query("INSERT INTO Grid (gXword, gX, gY, gType) VALUES (" & Num & ", 5, 5, " & CInt(Style) & ")")
+        Dim g As XGrid = NewGrid(Style)
+        g.GridNum = Num
+        g.CurY = 0 : g.CurX = 2 : g.FillBlock()
         For y As Integer = 0 To 4
             For x As Integer = 0 To 4
                 g.CurY = y
@@ -22,17 +30,13 @@ Public Class XGridTests
                 If g.sqGrid(y, x).EndOf = XGrid.EndWords.None Then g.AddLetter(Chr(65 + x))
             Next
         Next
-    End Sub
+        Return g
+    End Function
 
     <Fact>
     Public Sub NumberingWritesOneClueRowPerEntry()
-        NewFolder()
-        Query("INSERT INTO Grid (gXword, gX, gY, gType) VALUES (7, 5, 5, 0)")
-        Dim g As XGrid = NewGrid(XGrid.GridStyle.Blocks)
-        g.GridNum = 7
         ' Blocks at (0,2) and its mirror (4,2): rows 0 and 4 hold two 2-letter entries.
-        g.CurY = 0 : g.CurX = 2 : g.FillBlock()
-        Fill(g)
+        Dim g As XGrid = FullGrid(7, XGrid.GridStyle.Blocks)
         Assert.True(g.GridIsFull)
         g.NumberGrid()
 
@@ -58,12 +62,7 @@ Public Class XGridTests
 
     <Fact>
     Public Sub AlphabeticGridWritesAlphaClueRowsByStartLetter()
-        NewFolder()
-        Query("INSERT INTO Grid (gXword, gX, gY, gType) VALUES (3, 5, 5, 2)")
-        Dim g As XGrid = NewGrid(XGrid.GridStyle.BlocksAlpha)
-        g.GridNum = 3
-        g.CurY = 0 : g.CurX = 2 : g.FillBlock()
-        Fill(g)
+        Dim g As XGrid = FullGrid(3, XGrid.GridStyle.BlocksAlpha)
         g.NumberGrid()
         Dim Rows As DataTable = Query("SELECT cAD, cLetter, cClue, cLength FROM AlphaClues WHERE cXword=3 ORDER BY cNum")
         Assert.Equal(12, Rows.Rows.Count)

@@ -469,7 +469,6 @@ Public Class frmMain
         g.Title = MySet.Fields("gTitle").Value & ""
         g.Preamble = MySet.Fields("gPreamble").Value & ""
         g.Setting = curGrid.Setting
-        ReDim g.sqGrid(g.sqDown, g.sqAcross)
         ReadLetters(g)
         Return g
     End Function
