@@ -197,7 +197,7 @@ Module Module1
     ''' CurSet gets the element-wise Or of both masks, so an icon is active if either mode enables
     ''' it. Entries above NumIcons keep their old values.
     ''' </summary>
-    Sub andSet(ByVal a As Array, ByVal b As Array)
+    Sub OrSet(ByVal a As Array, ByVal b As Array)
         Dim i As Integer
         For i = 0 To frmMain.NumIcons
 

@@ -71,15 +71,15 @@ Public Class frmMain
         Setting = curGrid.Setting
         SetArrays()
         If Not HasGrid Then
-            andSet(Files, Files)
+            OrSet(Files, Files)
         ElseIf Not Setting Then
-            andSet(Files, IIf(curGrid.gStyle = GridStyle.Skeleton, SolveSkeleton, Solve))
+            OrSet(Files, IIf(curGrid.gStyle = GridStyle.Skeleton, SolveSkeleton, Solve))
         Else
-            andSet(Files, IIf(curGrid.gStyle = GridStyle.Bars, MELVOFENBars, MELVOFENBlock))
+            OrSet(Files, IIf(curGrid.gStyle = GridStyle.Bars, MELVOFENBars, MELVOFENBlock))
         End If
         ' Until there is a grid, the control takes no click and no key.
         curGrid.Enabled = HasGrid
-        If HasGrid And curGrid.GridIsFull Then andSet(CurSet, IIf(Setting, SetFullSetting, SetFullSolving))
+        If HasGrid And curGrid.GridIsFull Then OrSet(CurSet, IIf(Setting, SetFullSetting, SetFullSolving))
         ' Numbering marks the grid's row, so it is offered once the grid is saved.
         For Each b As ToolStripItem In ToolStrip1.Items
             b.Enabled = CurSet(CInt(b.Name.Substring(1))) And Not (b.Name = "B28" And curGrid.GridNum = 0)

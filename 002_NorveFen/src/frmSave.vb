@@ -6,7 +6,7 @@ Public Class frmSave
 
     Private Sub frmSave_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim NewGrid As DataRow
-        Dim New1 As Boolean = False
+        Dim IsNewRow As Boolean = False
         Dim i As Integer
 
         NewRec = False
@@ -29,7 +29,7 @@ Public Class frmSave
         If Me.GridDataGridView.Rows.Count = 0 Then
             NewGrid = DsMELVOFEN.Grid.NewGridRow
             NewGrid("gxword") = NextGrid
-            New1 = True
+            IsNewRow = True
         Else
             NewGrid = DsMELVOFEN.Grid.Rows(0)
         End If
@@ -46,7 +46,7 @@ Public Class frmSave
             NewGrid("gIsFull") = .GridIsFull
             NewGrid("gScore") = .Score
         End With
-        If New1 Then
+        If IsNewRow Then
             DsMELVOFEN.Grid.Rows.Add(NewGrid)
         End If
         ' EndEdit commits any pending row edit so that Update writes it. Opening this form already
