@@ -1,3 +1,5 @@
+Imports WindowsControlLibrary1.XGrid
+
 Public Class frmBatchPrint
 
     Private Sub GridBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridBindingNavigatorSaveItem.Click
@@ -12,11 +14,11 @@ Public Class frmBatchPrint
         Me.GridTableAdapter1.Fill(Me.DsMELVOFEN1.Grid)
         Dim r As DataGridViewRow
         For Each r In GridDataGridView.Rows
-            If r.Cells("gType").Value = 0 Then
+            If r.Cells("gType").Value = GridStyle.Blocks Then
                 r.Cells("Type").Value = "Blocks"
-            ElseIf r.Cells("gType").Value = 1 Then
+            ElseIf r.Cells("gType").Value = GridStyle.Bars Then
                 r.Cells("Type").Value = "Bars"
-            ElseIf r.Cells("gType").Value = 2 Then
+            ElseIf r.Cells("gType").Value = GridStyle.BlocksAlpha Then
                 r.Cells("Type").Value = "Blocks Alpha"
             End If
             ' Type and Print are unbound columns, so these values are never saved and every row

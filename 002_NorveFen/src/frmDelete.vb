@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports WindowsControlLibrary1.XGrid
 Public Class frmDelete
 
     Private Sub frmDelete_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -7,9 +8,9 @@ Public Class frmDelete
         For iRow As Integer = 0 To grdDelete.Rows.Count - 1
             With grdDelete.Rows(iRow)
                 ' A gtype of 0 shows Blocks, 1 shows Bars, and any other value shows Alpha.
-                If .Cells("gtype").Value = 0 Then
+                If .Cells("gtype").Value = GridStyle.Blocks Then
                     .Cells("Type").Value = "Blocks"
-                ElseIf .Cells("gtype").Value = 1 Then
+                ElseIf .Cells("gtype").Value = GridStyle.Bars Then
                     .Cells("Type").Value = "Bars"
                 Else
                     .Cells("Type").Value = "Alpha"

@@ -48,15 +48,15 @@ Public Class frmLoad
         Dim i As Integer
         For i = 0 To GridDataGridView.Rows.Count - 1
             Select Case GridDataGridView.Rows(i).Cells("gtype").Value
-                Case 0
+                Case GridStyle.Blocks
                     GridDataGridView.Rows(i).Cells("myType").Value = "Blocks"
-                Case 1
+                Case GridStyle.Bars
                     GridDataGridView.Rows(i).Cells("myType").Value = "Bars"
-                Case 2
+                Case GridStyle.BlocksAlpha
                     GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Alpha"
-                Case 3
+                Case GridStyle.Skeleton
                     GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Skeleton"
-                Case 4
+                Case GridStyle.NumberPuzzle
                     GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Num.Puzz"
 
             End Select
@@ -401,7 +401,7 @@ Public Class frmLoad
             ' The in-memory grid takes the same "Sk" suffix as the stored record, so the name
             ' matches the new row.
             If Not IsDBNull(.Name) Then .gName = .gName & "Sk" : .Name = .gName
-            .gStyle = 3
+            .gStyle = GridStyle.Skeleton
             .Symmetry = False
             .Title = .Title & " Skeleton"
         End With
@@ -441,7 +441,7 @@ Public Class frmLoad
             ' The in-memory grid takes the same "NP" suffix as the stored record, so the name
             ' matches the new row.
             If Not IsDBNull(.Name) Then .gName = .gName & "NP" : .Name = .gName
-            .gStyle = 4
+            .gStyle = GridStyle.NumberPuzzle
             .Symmetry = False
             .Title = .Title & " Num. Puzzle"
         End With

@@ -1,3 +1,5 @@
+Imports WindowsControlLibrary1.XGrid
+
 Public Class frmSave
     Dim MyGrid As New WindowsControlLibrary1.XGrid
     Private Sub GridBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridBindingNavigatorSaveItem.Click
@@ -16,11 +18,11 @@ Public Class frmSave
             ' The Type column is unbound and is filled from the gType code. Any code outside 0 to
             ' 4 leaves it blank.
             Select Case Me.GridDataGridView.Rows(i).Cells("gtype").Value
-                Case 0 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Blocks"
-                Case 1 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bars"
-                Case 2 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Alpha"
-                Case 3 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Skeleton"
-                Case 4 : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Num.Puzzle"
+                Case GridStyle.Blocks : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Blocks"
+                Case GridStyle.Bars : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bars"
+                Case GridStyle.BlocksAlpha : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Alpha"
+                Case GridStyle.Skeleton : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Skeleton"
+                Case GridStyle.NumberPuzzle : Me.GridDataGridView.Rows(i).Cells("myType").Value = "Bl. Num.Puzzle"
 
             End Select
         Next i
@@ -57,11 +59,11 @@ Public Class frmSave
         ' labelled again below.
         Me.GridTableAdapter1.FillByTop(DsMELVOFEN.Grid)
         Select Case frmMain.curGrid.gStyle
-            Case 1 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bars"
-            Case 0 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Blocks"
-            Case 2 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Alpha"
-            Case 3 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Skeleton"
-            Case 4 : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Num.Puzzle"
+            Case GridStyle.Bars : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bars"
+            Case GridStyle.Blocks : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Blocks"
+            Case GridStyle.BlocksAlpha : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Alpha"
+            Case GridStyle.Skeleton : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Skeleton"
+            Case GridStyle.NumberPuzzle : Me.GridDataGridView.Rows(0).Cells("mytype").Value = "Bl. Num.Puzzle"
 
         End Select
     End Sub
@@ -90,11 +92,11 @@ Public Class frmSave
         DsMELVOFEN.Grid.Rows.Add(NewGrid)
         Select Case frmMain.curGrid.gStyle
             ' The added row is expected at index 1, after the single row left by the form load.
-            Case 1 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bars"
-            Case 0 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Blocks"
-            Case 2 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bl. Alpha"
-            Case 3 : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bl. Skeleton"
-            Case 4 : Me.GridDataGridView.Rows(1).Cells("myType").Value = "Bl. Num.Puzzle"
+            Case GridStyle.Bars : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bars"
+            Case GridStyle.Blocks : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Blocks"
+            Case GridStyle.BlocksAlpha : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bl. Alpha"
+            Case GridStyle.Skeleton : Me.GridDataGridView.Rows(1).Cells("mytype").Value = "Bl. Skeleton"
+            Case GridStyle.NumberPuzzle : Me.GridDataGridView.Rows(1).Cells("myType").Value = "Bl. Num.Puzzle"
 
         End Select
         WriteLetters()
