@@ -18,7 +18,7 @@ Public Module ModuleXgrid
         Dim fso As Object
         Dim drvs As Object
         Dim dr As Object
-        Dim temp As Object
+        Dim temp As String
 
         fso = CreateObject("Scripting.FileSystemObject")
         drvs = fso.Drives
@@ -28,25 +28,25 @@ Public Module ModuleXgrid
                 Case 1
                     If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
                         temp = dr.DriveLetter & ":\" & f
-                        FindFolder = CStr(temp)
+                        FindFolder = temp
                         Exit Function
                     End If
                 Case 2
                     If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
                         temp = dr.DriveLetter & ":\" & f
-                        FindFolder = CStr(temp)
+                        FindFolder = temp
                         Exit Function
                     End If
                 Case 3
                     If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
                         ' A network drive yields its share path instead of the drive letter.
                         temp = dr.ShareName & "\" & f
-                        FindFolder = CStr(temp)
+                        FindFolder = temp
                         Exit Function
                     End If
             End Select
         Next
-        FindFolder = CStr(temp)
+        FindFolder = temp
     End Function
 
 End Module

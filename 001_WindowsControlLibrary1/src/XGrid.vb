@@ -1325,7 +1325,6 @@ Public Class XGrid
         Dim ppt As Point
 
         Dim NewPt As Point
-        Dim lENGTH As Integer
         Dim MyStatus As Integer
         ii = 0
         Me.UnHiLightClue()
@@ -1426,8 +1425,7 @@ Public Class XGrid
 
                 End If
             End If
-            lENGTH = ii
-            Me.CurClueLen = lENGTH
+            Me.CurClueLen = ii
         End If
     End Sub
     ''' <summary>
@@ -1440,7 +1438,6 @@ Public Class XGrid
         Dim ppt As Point
 
         Dim NewPt As Point
-        Dim lENGTH As Integer
         ii = 0
         Me.UnHiLightClue()
         Ltr = Me.FindClueAlpha()
@@ -1533,8 +1530,7 @@ Public Class XGrid
                     CurY = NewPt.Y
                 End If
             End If
-            lENGTH = ii
-            Me.CurClueLen = lENGTH
+            Me.CurClueLen = ii
         End If
     End Sub
     Public Sub UnHiLightClue()
@@ -1721,9 +1717,7 @@ Public Class XGrid
             ii += 1
         End While
 
-        Dim tstr As String
-        tstr = Val(RetStr)
-        Return tstr
+        Return Val(RetStr)
     End Function
 
     ''' <summary>
@@ -1734,13 +1728,6 @@ Public Class XGrid
         'Supplied with a string s this returns the first letter 
         'after any leading spaces
         Dim ii As Integer
-        Dim IsCatch As Boolean
-        Dim RetStr As String
-        Dim IsNumber As Boolean
-
-        IsCatch = False
-        IsNumber = False
-        RetStr = ""
 
         ii = 1
         Do While Mid(s, ii, 1) = " "
@@ -2133,7 +2120,7 @@ Public Class XGrid
                     Next LoopDown
                     doDownClue = False
                 Next LoopAcross
-            Else 'exo aaand blocks Alpha
+            Else 'blocks Alpha
                 'find all the clues across
                 WasAcross = XGrid.Direction.Across
                 ' Alphabetic blocks key each entry by the Letter in its start square and write

@@ -39,7 +39,6 @@ Public Class frmOptions
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
         Dim br As New SolidBrush(Color.Black)
         Dim pn As Pen = New Pen(Color.Black)
-        Dim cConv As New ColorConverter
         Dim rsControl As DAO.Recordset
         Dim sList As String = "SELECT * from Control"
         rsControl = cDB.OpenRecordset(sList)
@@ -92,7 +91,6 @@ Public Class frmOptions
     End Sub
 
     Private Sub frmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim cConv As New ColorConverter
         ControlTableAdapter1.Fill(DsMELVOFEN.Control)
 
 

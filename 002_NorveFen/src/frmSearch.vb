@@ -140,7 +140,7 @@ Public Class frmSearch
             Do While MySet.EOF = False
                 sl = CountSpaces(MySet.Fields("spval").Value)
                 sp = MySet.Fields("spval").Value
-                SearchText = ReturnPhrase(CInt(sl), CLng(sp), CStr(MySet.Fields("phrase").Value), " ")
+                SearchText = ReturnPhrase(CInt(sl), sp, CStr(MySet.Fields("phrase").Value), " ")
                 frmMain.lbResults.Items.Add(SearchText)
                 MySet.MoveNext()
             Loop
