@@ -5,7 +5,7 @@ Imports System.IO
 ''' directory (drive C of the FileSystemObject and DAO stand-ins).
 ''' </summary>
 Public Module TestDb
-    Public ReadOnly Schema As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(TestDb).Assembly.Location), "../../../../002_NorveFen/accessdb/XWordDotNet"))
+    Public ReadOnly Schema As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(TestDb).Assembly.Location), "../../../../NorveFen/accessdb/XWordDotNet"))
 
     Public Function NewFolder() As String
         Dim Root As String = Path.Combine(Path.GetTempPath(), "xw" & Guid.NewGuid().ToString("N"))
