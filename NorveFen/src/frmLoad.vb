@@ -97,9 +97,6 @@ Public Class frmLoad
             .Symmetry = GridDataGridView.Rows(i).Cells("gSymmetry").Value
             .Title = GridDataGridView.Rows(i).Cells("gTitle").Value
             .Clues = GridDataGridView.Rows(i).Cells("gClues").Value
-            ' The grid array is resized to the row's dimensions, so any squares from the
-            ' previous grid are dropped.
-            ReDim .sqGrid(.sqDown, .sqAcross)
             If .sqAcross <= 20 Then
                 .SqHeight = 32
                 .SqWidth = 32

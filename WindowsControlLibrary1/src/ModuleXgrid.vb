@@ -16,37 +16,19 @@ Public Module ModuleXgrid
     Public Function FindFolder(ByVal f As String) As String
 
         Dim fso As Object
-        Dim drvs As Object
         Dim dr As Object
-        Dim temp As String
 
         fso = CreateObject("Scripting.FileSystemObject")
-        drvs = fso.Drives
-        temp = ""
-        For Each dr In drvs
+        For Each dr In fso.Drives
             Select Case dr.DriveType
-                Case 1
-                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
-                        temp = dr.DriveLetter & ":\" & f
-                        FindFolder = temp
-                        Exit Function
-                    End If
-                Case 2
-                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
-                        temp = dr.DriveLetter & ":\" & f
-                        FindFolder = temp
-                        Exit Function
-                    End If
+                Case 1, 2
+                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then Return dr.DriveLetter & ":\" & f
                 Case 3
-                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then
-                        ' A network drive yields its share path instead of the drive letter.
-                        temp = dr.ShareName & "\" & f
-                        FindFolder = temp
-                        Exit Function
-                    End If
+                    ' A network drive yields its share path instead of the drive letter.
+                    If fso.FolderExists(dr.DriveLetter & ":\" & f) Then Return dr.ShareName & "\" & f
             End Select
         Next
-        FindFolder = temp
+        Return ""
     End Function
 
 End Module
